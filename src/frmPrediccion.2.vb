@@ -3,7 +3,7 @@ Option Strict On
 Partial Public Class frmPrediccion
     Inherits System.Windows.Forms.Form
 
-    Private Sub frmPrediccion_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmPrediccion_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' ¿Debo bloquear los campos del formulario?
         If xti_TipOpera = "CONSULTA" Or xti_TipOpera = "BAJA" Then BloqueaTextBox(Me)
 

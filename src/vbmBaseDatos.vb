@@ -106,9 +106,9 @@ Module vbmBaseDatos
 
         End If
 
-        ' Model, type and brand filters apply only to NeumatiTra; for other tables these texts are
-        ' ignored.
-        If NombreTabla = "NeumatiTra" Then
+        ' Model, type and brand filters apply to the tyre tables, and the model filter to Tractores,
+        ' whose list passes no type or brand; for other tables these texts are ignored.
+        If NombreTabla = "NeumatiTra" Or NombreTabla = "NeumatiDel" Or NombreTabla = "Tractores" Then
 
             If txtModelo <> "" Then
 

@@ -3,7 +3,7 @@
 # The saved configuration goes to a throw-away HOME, so the user's own is left alone.
 set -euo pipefail
 cd "$(dirname "$0")/.."
-dotnet build tests/TRACTORPT.Tests -nologo -v q
+dotnet build tests/TRACTORPT.Tests -nologo -v q -clp:ErrorsOnly
 cd tests/TRACTORPT.Tests/bin/Debug
 salida=$(mktemp)
 estado=0

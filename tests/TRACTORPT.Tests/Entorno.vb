@@ -55,7 +55,9 @@ Public MustInherit Class Entorno
                         Mensajes.Add("sin respuesta: " & modal.Name)
                         modal.DialogResult = DialogResult.Cancel
                     Else
-                        pendientes.Dequeue()(modal)
+                        ' Posted, so that the timer ticks again in the windows that the answer opens.
+                        Dim respuesta = pendientes.Dequeue()
+                        modal.BeginInvoke(Sub() respuesta(modal))
                     End If
                 End Sub
             reloj.Start()
@@ -74,6 +76,11 @@ Public MustInherit Class Entorno
         Dim mensaje As String = ""
         Assert.True(LeeMensaje(id, m_Idioma, mensaje))
         Return mensaje
+    End Function
+
+    ''' <summary>The first cells of a grid's rows, without the row for a new record.</summary>
+    Protected Shared Function Filas(rejilla As DataGridView) As String()
+        Return rejilla.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(0).Value)).ToArray()
     End Function
 
     ''' <summary>The main window, started and shown as My.MyApplication does.</summary>
