@@ -1,29 +1,30 @@
 -- Schema of "DBTraccion con Datos.mdb", an SQLite file read through the OLE DB stand-in.
--- Numbers are DOUBLE so that they read back as Double, as from the Access file.
+-- Numbers are DOUBLE so that they read back as Double, as from the Access file. References compare
+-- as Jet compares them, without trailing spaces (the tyre and condition inserts append one).
 
 CREATE TABLE Tractores (
-    cod_referencia TEXT PRIMARY KEY, cod_modelo TEXT, qnu_potencia DOUBLE, qnu_PesEjeTra DOUBLE,
+    cod_referencia TEXT COLLATE RTRIM PRIMARY KEY, cod_modelo TEXT, qnu_potencia DOUBLE, qnu_PesEjeTra DOUBLE,
     qnu_PesEjeDel DOUBLE, qnu_PesEstTot DOUBLE, qnu_Batalla DOUBLE, qnu_AltEngan DOUBLE,
     qnu_AbsCentMas DOUBLE, qnu_RelMecani DOUBLE, txt_descripcion TEXT);
 
 CREATE TABLE NeumatiTra (
-    cod_referencia TEXT PRIMARY KEY, cod_tipo TEXT, cod_marca TEXT, cod_modelo TEXT,
+    cod_referencia TEXT COLLATE RTRIM PRIMARY KEY, cod_tipo TEXT, cod_marca TEXT, cod_modelo TEXT,
     qnu_anchobalon DOUBLE, qnu_diameLlanta DOUBLE, qnu_pulgadas DOUBLE, qnu_diameSinCar DOUBLE,
     qnu_PresInfla DOUBLE, qnu_radioEst DOUBLE, qnu_radioRod DOUBLE, qnu_PesoMax DOUBLE,
     txt_descripcion TEXT);
 
 CREATE TABLE NeumatiDel (
-    cod_referencia TEXT PRIMARY KEY, cod_tipo TEXT, cod_marca TEXT, cod_modelo TEXT,
+    cod_referencia TEXT COLLATE RTRIM PRIMARY KEY, cod_tipo TEXT, cod_marca TEXT, cod_modelo TEXT,
     qnu_anchobalon DOUBLE, qnu_diameLlanta DOUBLE, qnu_pulgadas DOUBLE, qnu_diameSinCar DOUBLE,
     qnu_PresInfla DOUBLE, qnu_radioEst DOUBLE, qnu_radioRod DOUBLE, qnu_PesoMax DOUBLE,
     txt_descripcion TEXT);
 
 CREATE TABLE Condiciones (
-    cod_referencia TEXT PRIMARY KEY, qnu_IndCono DOUBLE, qnu_TracHor DOUBLE, txt_descripcion TEXT);
+    cod_referencia TEXT COLLATE RTRIM PRIMARY KEY, qnu_IndCono DOUBLE, qnu_TracHor DOUBLE, txt_descripcion TEXT);
 
 CREATE TABLE Predicciones (
-    cod_referencia TEXT PRIMARY KEY, cod_RefTrac TEXT, cod_RefNeuTra TEXT, cod_RefNeuDel TEXT,
-    cod_RefCondi TEXT, xti_TipTeoria TEXT, xti_TipTracc TEXT,
+    cod_referencia TEXT COLLATE RTRIM PRIMARY KEY, cod_RefTrac TEXT COLLATE RTRIM, cod_RefNeuTra TEXT COLLATE RTRIM, cod_RefNeuDel TEXT COLLATE RTRIM,
+    cod_RefCondi TEXT COLLATE RTRIM, xti_TipTeoria TEXT, xti_TipTracc TEXT,
     qnu_NumCar_CN1 DOUBLE, qnu_NumCar_CN2 DOUBLE, qnu_Coefi_BN1 DOUBLE, qnu_Coefi_BN2 DOUBLE,
     qnu_Coefi_MN1 DOUBLE, qnu_Coefi_MN2 DOUBLE, qnu_ResiRod_RK1 DOUBLE, qnu_ResiRod_RK2 DOUBLE,
     qnu_PariRod_Mk DOUBLE, qnu_Deslizam_D DOUBLE, qnu_Deslizam_D2 DOUBLE, qnu_CoefTrac_mut DOUBLE,

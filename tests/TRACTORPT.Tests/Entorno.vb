@@ -71,12 +71,35 @@ Public MustInherit Class Entorno
         Return Sub(f) f.DialogResult = resultado
     End Function
 
+    ''' <summary>The control of that name in a window.</summary>
+    Protected Shared Function Campo(ventana As Control, nombre As String) As Control
+        Return ventana.Controls.Find(nombre, True).Single()
+    End Function
+
+    ''' <summary>Clicks the button of that name in a window.</summary>
+    Protected Shared Sub Boton(ventana As Control, nombre As String)
+        DirectCast(Campo(ventana, nombre), Button).PerformClick()
+    End Sub
+
     ''' <summary>The text of a message in the current language.</summary>
     Protected Shared Function Texto(id As String) As String
         Dim mensaje As String = ""
         Assert.True(LeeMensaje(id, m_Idioma, mensaje))
         Return mensaje
     End Function
+
+    ''' <summary>Runs SQL on the test's database, with its ? marks bound to valores.</summary>
+    Protected Sub Sql(texto As String, ParamArray valores() As Object)
+        Using conexion As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & BaseDatos)
+            conexion.Open()
+            Dim comando = conexion.CreateCommand()
+            comando.CommandText = texto
+            For Each valor In valores
+                comando.Parameters.Add(New Mono.Data.Sqlite.SqliteParameter() With {.Value = valor})
+            Next
+            comando.ExecuteNonQuery()
+        End Using
+    End Sub
 
     ''' <summary>The first cells of a grid's rows, without the row for a new record.</summary>
     Protected Shared Function Filas(rejilla As DataGridView) As String()
