@@ -39,9 +39,9 @@ Public Class frmConfiguracion
         Dim l_Donde As String
 
         l_Donde = Application.ExecutablePath
-        ' m_NameBBDD must contain a backslash, or Substring throws. For example, C:\Datos\x.accdb
-        ' opens the dialog in C:\Datos.
-        l_Donde = m_NameBBDD.Substring(0, m_NameBBDD.LastIndexOf("\"))
+        ' The dialog opens in the folder of the current database; for example, C:\Datos\x.accdb
+        ' opens it in C:\Datos.
+        l_Donde = IO.Path.GetDirectoryName(m_NameBBDD)
 
         l_dialogo.InitialDirectory = l_Donde
         l_dialogo.Filter = "Base de datos (*.mdb,*.accdb)|*.mdb;*.accdb"

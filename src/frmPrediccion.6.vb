@@ -19,13 +19,13 @@ Partial Public Class frmPrediccion
         ' "MN" with "SIMPLE" gives Plantillas\MnST.xlt. Any other theory leaves only "ST.xlt" or
         ' "DT.xlt", and the existence check below rejects it unless such a file exists.
         If m_TipTeoria = "CNORI" Then
-            RutaPlantilla = aPath.Substring(0, aPath.LastIndexOf("\")) + "\Plantillas\Cn"
+            RutaPlantilla = IO.Path.GetDirectoryName(aPath) + "\Plantillas\Cn"
         ElseIf m_TipTeoria = "CNMOD" Then
-            RutaPlantilla = aPath.Substring(0, aPath.LastIndexOf("\")) + "\Plantillas\CnMod"
+            RutaPlantilla = IO.Path.GetDirectoryName(aPath) + "\Plantillas\CnMod"
         ElseIf m_TipTeoria = "MN" Then
-            RutaPlantilla = aPath.Substring(0, aPath.LastIndexOf("\")) + "\Plantillas\Mn"
+            RutaPlantilla = IO.Path.GetDirectoryName(aPath) + "\Plantillas\Mn"
         ElseIf m_TipTeoria = "BN" Then
-            RutaPlantilla = aPath.Substring(0, aPath.LastIndexOf("\")) + "\Plantillas\Bn"
+            RutaPlantilla = IO.Path.GetDirectoryName(aPath) + "\Plantillas\Bn"
         End If
 
         ' Any value other than "SIMPLE" selects the double-traction template.

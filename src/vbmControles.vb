@@ -428,7 +428,7 @@ Err_Habilitar:
         On Error GoTo Err_ImpExcel
 
         Ruta = System.Windows.Forms.Application.ExecutablePath
-        Libro = Ruta.Substring(0, Ruta.LastIndexOf("\")) & "\Plantillas\Exportar.xlt"
+        Libro = IO.Path.GetDirectoryName(Ruta) & "\Plantillas\Exportar.xlt"
 
         ' Excel is shown before filling, so the user sees the rows appear; the instance is left
         ' running for the user.
@@ -1305,7 +1305,7 @@ Err_ImpExcel:
 
 
         Ruta = System.Windows.Forms.Application.ExecutablePath
-        NomPlantilla = Ruta.Substring(0, Ruta.LastIndexOf("\")) & "\Plantillas\Ayuda_" & m_Idioma & ".doc"
+        NomPlantilla = IO.Path.GetDirectoryName(Ruta) & "\Plantillas\Ayuda_" & m_Idioma & ".doc"
 
         If Not ExisteFichero(NomPlantilla) Then
             Call PresentarMensaje("NOPLANTILLA")

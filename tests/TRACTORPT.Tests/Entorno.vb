@@ -27,8 +27,10 @@ Public MustInherit Class Entorno
 
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each abierta As Form In Application.OpenForms.Cast(Of Form).ToList()
+            abierta.Close()
             abierta.Dispose()
         Next
+        Application.DoEvents()
     End Sub
 
     ''' <summary>
@@ -38,11 +40,16 @@ Public MustInherit Class Entorno
     Protected Sub Con(accion As Action, ParamArray respuestas() As Action(Of Form))
         Dim pendientes As New Queue(Of Action(Of Form))(respuestas)
         Dim vistos As New HashSet(Of Form)
+        ' A window is answered on the tick after the one that first finds it, once its own loop runs.
+        Dim encontrada As Form = Nothing
         Using reloj As New Timer With {.Interval = 50}
             AddHandler reloj.Tick,
                 Sub()
                     Dim modal As Form = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Modal AndAlso f.Visible AndAlso Not vistos.Contains(f))
-                    If modal Is Nothing Then Return
+                    If modal Is Nothing OrElse modal IsNot encontrada Then
+                        encontrada = modal
+                        Return
+                    End If
                     vistos.Add(modal)
                     Dim campo = modal.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                     If campo IsNot Nothing Then
