@@ -12,7 +12,8 @@ Partial Public Class frmPrediccion
         ' This must run first, because the dispatch below reads the fields it sets.
         Call TipoTeoria_SelTrac()
         'Vaciamos los elementos que podrían estar llenos de análisis previos y no renovados
-        Call VaciarOpcionales()
+        ' Only a run that shows its results renews them; the report's run keeps those on screen.
+        If OnLine Then Call VaciarOpcionales()
         ' m_TipTeoria and m_SelTraccion are only reassigned when the combo text maps to a known
         ' order. An order of -1 leaves the values from the previous run in place, so that earlier
         ' theory is recalculated. A combination that matches no branch calculates nothing, and

@@ -162,7 +162,7 @@ Module vbmControles
         End If
 
         n = Len(Cadena)
-        Cadena_Res = 0
+        Cadena_Res = ""
         Dim Marca As Boolean
         Marca = False
 

@@ -12,8 +12,9 @@ Public MustInherit Class Entorno
     ' The texts of the message boxes and timed messages seen, in order.
     Protected ReadOnly Mensajes As New List(Of String)
 
-    ' The lines that the Excel and Word stand-ins wrote.
+    ' The lines that the Excel and Word stand-ins wrote, and the console they are taken from.
     Protected ReadOnly Salida As New IO.StringWriter()
+    Private ReadOnly Consola As IO.TextWriter = Console.Out
 
     Protected Sub New()
         IO.Directory.CreateDirectory(Carpeta)
@@ -31,6 +32,7 @@ Public MustInherit Class Entorno
             abierta.Dispose()
         Next
         Application.DoEvents()
+        Console.SetOut(Consola)
     End Sub
 
     ''' <summary>

@@ -1,0 +1,131 @@
+''' <summary>
+''' The prediction jobs. The tractor (axles 3000 and 2000 kg, wheelbase 2.5 m, hitch 0.6 m,
+''' ratio 1.2), the rear tyre (0.5 m wide, 1.8 m unloaded, rolling radius 0.8 m, loaded radius
+''' 0.7 m, rim 38", 3000 kg), the front tyre (0.3, 1.2, 0.55, 0.5, rim 24", 2000 kg) and the
+''' condition (cone index 800, pull 1500 kg) give the expected results, worked out by hand from
+''' the formulas of frmPrediccion.3 to .5.
+''' </summary>
+Public Class PrediccionTests
+    Inherits Entorno
+
+    Public Sub New()
+        Sql("INSERT INTO Tractores (cod_referencia, cod_modelo, qnu_potencia, qnu_PesEjeTra, qnu_PesEjeDel, qnu_PesEstTot, qnu_Batalla, qnu_AltEngan, qnu_AbsCentMas, qnu_RelMecani) VALUES (?,?,?,?,?,?,?,?,?,?)",
+            "T1", "M1", 100, 3000, 2000, 5000, 2.5, 0.6, 1, 1.2)
+        Sql("INSERT INTO NeumatiTra (cod_referencia, cod_modelo, qnu_anchobalon, qnu_diameLlanta, qnu_pulgadas, qnu_diameSinCar, qnu_radioEst, qnu_radioRod, qnu_PesoMax) VALUES (?,?,?,?,?,?,?,?,?)",
+            "NT1 ", "R", 0.5, 0.9652, 38, 1.8, 0.7, 0.8, 3000)
+        Sql("INSERT INTO NeumatiDel (cod_referencia, cod_modelo, qnu_anchobalon, qnu_diameLlanta, qnu_pulgadas, qnu_diameSinCar, qnu_radioEst, qnu_radioRod, qnu_PesoMax) VALUES (?,?,?,?,?,?,?,?,?)",
+            "ND1 ", "F", 0.3, 0.6096, 24, 1.2, 0.5, 0.55, 2000)
+        Sql("INSERT INTO Condiciones (cod_referencia, qnu_IndCono, qnu_TracHor) VALUES (?,?,?)", "C1 ", 800, 1500)
+    End Sub
+
+    ' Chooses the records, the theory and the traction, as a user picks them from the lists.
+    Private Shared Sub Elegir(ficha As frmPrediccion, teoria As String, traccion As String)
+        ficha.cmbRefTractor.SelectedItem = "T1"
+        ficha.cmbRefNeuTra.SelectedItem = "NT1 "
+        ficha.cmbRefNeuDel.SelectedItem = "ND1 "
+        ficha.cmbRefCondi.SelectedItem = "C1 "
+        ficha.cmbTeoriaPred.SelectedItem = TituloTeoria(teoria, m_Idioma)
+        ficha.cmbTraccPred.SelectedItem = TituloTraccion(traccion, m_Idioma)
+    End Sub
+
+    ' Opens Crear Predicción from the main window and runs respuesta on the form.
+    Private Sub Crear(respuesta As Action(Of frmPrediccion), ParamArray otras() As Action(Of Form))
+        Dim ventana = Principal()
+        Con(Sub() ventana.mnuAltPre.PerformClick(), {CType(Sub(f) respuesta(DirectCast(f, frmPrediccion)), Action(Of Form))}.Concat(otras).ToArray())
+    End Sub
+
+    Private Shared Function Numero(caja As TextBox) As Double
+        Return CDbl(caja.Text)
+    End Function
+
+    <Theory>
+    <InlineData("CNORI", "SIMPLE", 3473.7, "txtNumCar_CN1", 42.2572, 9.7, 0.0, 47, 0)>
+    <InlineData("CNMOD", "SIMPLE", 3473.7, "txtNumCar_CN1", 42.2572, 15.0, 0.0, 47, 0)>
+    <InlineData("CNORI", "DOBLE", 3473.7, "txtNumCar_CN1", 42.2572, 15.4, -2.5, 46, 7)>
+    <InlineData("CNMOD", "DOBLE", 3473.7, "txtNumCar_CN1", 42.2572, 23.7, 7.5, 46, 7)>
+    <InlineData("MN", "SIMPLE", 3468.8, "txtCoefi_MN1", 19.5562, 12.0, 0.0, 53, 0)>
+    <InlineData("MN", "DOBLE", 3468.8, "txtCoefi_MN1", 19.5562, 14.8, -3.2, 52, 7)>
+    <InlineData("BN", "SIMPLE", 3461.0, "txtCoefi_BN1", 55.1043, 10.9, 0.0, 59, 0)>
+    <InlineData("BN", "DOBLE", 3461.0, "txtCoefi_BN1", 55.1043, 14.7, -3.4, 58, 7)>
+    Public Sub CalculaLaTeoriaEImprimeSusValores(teoria As String, traccion As String, reaccion As Double, coeficiente As String, valor As Double, deslizamiento As Double, deslizamiento2 As Double, fila As Integer, columna2 As Integer)
+        Dim doble = traccion = "DOBLE"
+        Crear(Sub(ficha)
+                  Elegir(ficha, teoria, traccion)
+                  ficha.txtReferencia.Text = "P1"
+                  ficha.cmdEXEPrediccion.PerformClick()
+                  Assert.Equal(1, ficha.SSTabOpciones.SelectedIndex)
+                  Assert.Equal(doble, ficha.txtDelta2.Visible)
+                  Assert.Equal(Not doble, ficha.txtMUt.Visible)
+                  Assert.Equal(reaccion, Numero(ficha.txtReacVer1), 1)
+                  Assert.Equal(valor, Numero(DirectCast(Campo(ficha, coeficiente), TextBox)), 3)
+                  Assert.Equal(deslizamiento, Numero(ficha.txtDelta), 1)
+                  If doble Then Assert.Equal(deslizamiento2, Numero(ficha.txtDelta2), 1)
+                  ficha.txtVersPred.Text = "1"
+                  ficha.cmdImprimir.PerformClick()
+                  ficha.DialogResult = DialogResult.Cancel
+              End Sub)
+        Dim informe = Salida.ToString()
+        Assert.Contains("Excel: cell (4, 3) = P1" & Environment.NewLine, informe)
+        Assert.Contains("Excel: cell (9, 3) = 3000" & Environment.NewLine, informe)
+        Assert.Contains("Excel: cell (" & fila & ", 3) = " & deslizamiento.ToString(Globalization.CultureInfo.InvariantCulture) & Environment.NewLine, informe)
+        If doble Then Assert.Contains("Excel: cell (" & fila & ", " & columna2 & ") = " & deslizamiento2.ToString(Globalization.CultureInfo.InvariantCulture) & Environment.NewLine, informe)
+        Assert.Contains("Excel: sheet printed", informe)
+        Assert.DoesNotContain("Excel: cell (1, 1)", informe)
+    End Sub
+
+    <Fact>
+    Public Sub UnCalculoImposibleLoAvisa()
+        Crear(Sub(ficha)
+                  ficha.cmbRefTractor.SelectedItem = "T1"
+                  ficha.cmbRefNeuTra.Text = "NO EXISTE"
+                  ficha.cmbRefNeuDel.SelectedItem = "ND1 "
+                  ficha.cmbRefCondi.SelectedItem = "C1 "
+                  ficha.cmbTeoriaPred.SelectedItem = TituloTeoria("CNORI", m_Idioma)
+                  ficha.cmbTraccPred.SelectedItem = TituloTraccion("SIMPLE", m_Idioma)
+                  ficha.txtReferencia.Text = "P1"
+                  ficha.cmdEXEPrediccion.PerformClick()
+                  ficha.DialogResult = DialogResult.Cancel
+              End Sub, Pulsar(DialogResult.OK))
+        Assert.Equal({Texto("ERRCALCULO")}, Mensajes)
+    End Sub
+
+    <Fact>
+    Public Sub EnInglesElInformeLlevaLosLiteralesYLaVistaPreviaNoImprime()
+        SaveSetting("TRACTOR_PT", "Configuracion", "Idioma", "INGLES")
+        Crear(Sub(ficha)
+                  Elegir(ficha, "MN", "SIMPLE")
+                  ficha.txtReferencia.Text = "P1"
+                  ficha.txtVersPred.Text = "1"
+                  ficha.cmdEXEPrediccion.PerformClick()
+                  ficha.cmdVistaPrevia.PerformClick()
+                  ficha.DialogResult = DialogResult.Cancel
+              End Sub)
+        Dim informe = Salida.ToString()
+        Assert.Contains("MnST.xlt", informe)
+        Assert.Contains("Excel: cell (1, 1) = TRACTION PREDICTION - MN, SINGLE TRACTION", informe)
+        Assert.Contains("Excel: cell (53, 3) = 12", informe)
+        Assert.Contains("Excel: sheet previewed", informe)
+        Assert.DoesNotContain("printed", informe)
+    End Sub
+
+    <Fact>
+    Public Sub SinPlantillaLoAvisa()
+        Dim plantilla = IO.Path.Combine(IO.Path.GetDirectoryName(Application.ExecutablePath), "Plantillas", "BnDT.xlt")
+        IO.File.Move(plantilla, plantilla & ".aparte")
+        Try
+            Crear(Sub(ficha)
+                      Elegir(ficha, "BN", "DOBLE")
+                      ficha.txtReferencia.Text = "P1"
+                      ficha.txtVersPred.Text = "1"
+                      ficha.cmdEXEPrediccion.PerformClick()
+                      ficha.cmdImprimir.PerformClick()
+                      ficha.DialogResult = DialogResult.Cancel
+                  End Sub, Pulsar(DialogResult.OK))
+        Finally
+            IO.File.Move(plantilla & ".aparte", plantilla)
+        End Try
+        Assert.Equal({Texto("NOPLANTILLA")}, Mensajes)
+        Assert.DoesNotContain("Excel: workbook", Salida.ToString())
+    End Sub
+
+End Class
