@@ -110,9 +110,9 @@ Public MustInherit Class Entorno
         End Using
     End Sub
 
-    ''' <summary>The first cells of a grid's rows, without the row for a new record.</summary>
+    ''' <summary>The first cells of a grid's rows bound to records.</summary>
     Protected Shared Function Filas(rejilla As DataGridView) As String()
-        Return rejilla.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(0).Value)).ToArray()
+        Return rejilla.Rows.Cast(Of DataGridViewRow).Where(Function(r) r.DataBoundItem IsNot Nothing AndAlso Not r.IsNewRow).Select(Function(r) CStr(r.Cells(0).Value)).ToArray()
     End Function
 
     ''' <summary>The main window, started and shown as My.MyApplication does.</summary>

@@ -129,3 +129,149 @@ Public Class PrediccionTests
     End Sub
 
 End Class
+
+Public Class PrediccionListaTests
+    Inherits Entorno
+
+    Public Sub New()
+        Sql("INSERT INTO Tractores (cod_referencia, cod_modelo, qnu_potencia, qnu_PesEjeTra, qnu_PesEjeDel, qnu_PesEstTot, qnu_Batalla, qnu_AltEngan, qnu_AbsCentMas, qnu_RelMecani) VALUES (?,?,?,?,?,?,?,?,?,?)",
+            "T1", "M1", 100, 3000, 2000, 5000, 2.5, 0.6, 1, 1.2)
+        Sql("INSERT INTO NeumatiTra (cod_referencia, cod_modelo, qnu_anchobalon, qnu_diameLlanta, qnu_pulgadas, qnu_diameSinCar, qnu_radioEst, qnu_radioRod, qnu_PesoMax) VALUES (?,?,?,?,?,?,?,?,?)",
+            "NT1 ", "R", 0.5, 0.9652, 38, 1.8, 0.7, 0.8, 3000)
+        Sql("INSERT INTO NeumatiDel (cod_referencia, cod_modelo, qnu_anchobalon, qnu_diameLlanta, qnu_pulgadas, qnu_diameSinCar, qnu_radioEst, qnu_radioRod, qnu_PesoMax) VALUES (?,?,?,?,?,?,?,?,?)",
+            "ND1 ", "F", 0.3, 0.6096, 24, 1.2, 0.5, 0.55, 2000)
+        Sql("INSERT INTO Condiciones (cod_referencia, qnu_IndCono, qnu_TracHor) VALUES (?,?,?)", "C1 ", 800, 1500)
+        ' A stored prediction with every result at 0, as the program saves one.
+        Sql("INSERT INTO Predicciones VALUES (?,?,?,?,?,?,?," & String.Join(",", Enumerable.Repeat("0", 26)) & ",1)",
+            "P0", "T1", "NT1 ", "ND1 ", "C1 ", "CNORI", "SIMPLE")
+    End Sub
+
+    Private Function AbrirLista() As frmListPredic
+        Dim ventana = Principal()
+        ventana.toolListaPrediccion.PerformClick()
+        Return ventana.MdiChildren.OfType(Of frmListPredic).Single()
+    End Function
+
+    <Fact>
+    Public Sub LaListaMuestraLasPrediccionesGuardadas()
+        Dim lista = AbrirLista()
+        Assert.Equal({"P0"}, Filas(lista.grdPrediccion))
+        Dim tabla = lista.DBTraccion_con_DatosDataSet8.Predicciones
+        Assert.Equal("T1", tabla.Rows(0)("cod_RefTrac"))
+        Assert.Equal(1, tabla.Rows(0)("qnu_Version"))
+        lista.txtRefCondi.Text = "ZZ"
+        lista.cmdBuscar.PerformClick()
+        Assert.Empty(Filas(lista.grdPrediccion))
+        lista.cmdLimpiar.PerformClick()
+        lista.txtRefNeuDel.Text = "ND"
+        lista.cmdBuscar.PerformClick()
+        Assert.Equal({"P0"}, Filas(lista.grdPrediccion))
+    End Sub
+
+    <Fact>
+    Public Sub CreaYGuardaTodosLosResultadosQueLuegoSeConsultan()
+        Dim lista = AbrirLista()
+        Dim referencia As String = ""
+        Con(Sub() lista.cmdAñadir.PerformClick(),
+            Sub(f)
+                Dim ficha = DirectCast(f, frmPrediccion)
+                ficha.cmbRefTractor.SelectedItem = "T1"
+                ficha.cmbRefNeuTra.SelectedItem = "NT1 "
+                ficha.cmbRefNeuDel.SelectedItem = "ND1 "
+                ficha.cmbRefCondi.SelectedItem = "C1 "
+                ficha.cmbTeoriaPred.SelectedItem = TituloTeoria("BN", m_Idioma)
+                ficha.cmbTraccPred.SelectedItem = TituloTraccion("DOBLE", m_Idioma)
+                ficha.txtReferencia.Focus()
+                referencia = ficha.txtReferencia.Text
+                ficha.txtReferencia.Text = "P1"
+                ficha.txtVersPred.Text = "1"
+                ficha.cmdEXEPrediccion.PerformClick()
+                ficha.cmdAceptar.PerformClick()
+            End Sub)
+        Assert.Equal("T1-NT1 -ND1 -C1 -BN-Doble", referencia)
+        Assert.Equal({Texto("INSERTOK"), Texto("UPDATEOK")}, Mensajes)
+        Assert.Equal({"P0", "P1"}, Filas(lista.grdPrediccion))
+
+        Dim leida As frmPrediccion = Nothing
+        lista.grdPrediccion.CurrentCell = lista.grdPrediccion.Rows(1).Cells(0)
+        Con(Sub() lista.cmdConsul.PerformClick(), Sub(f)
+                                                      leida = DirectCast(f, frmPrediccion)
+                                                      Assert.False(leida.cmdEXEPrediccion.Visible)
+                                                      leida.cmdAceptar.PerformClick()
+                                                  End Sub)
+        Assert.Equal("T1", leida.cmbRefTractor.Text)
+        Assert.Equal("BN", leida.cmbTeoriaPred.Text)
+        Assert.Equal("Doble", leida.cmbTraccPred.Text)
+        Assert.Equal("1", leida.txtVersPred.Text)
+        Assert.Equal(3461.0, CDbl(leida.txtReacVer1.Text), 1)
+        Assert.Equal(14.7, CDbl(leida.txtDelta.Text), 1)
+        Assert.Equal(-3.4, CDbl(leida.txtDelta2.Text), 1)
+        Assert.Equal(55.1043, CDbl(leida.txtCoefi_BN1.Text), 3)
+        Assert.Equal("3000", leida.txtPesEjeTra.Text)
+        Assert.Equal("800", leida.txtIndiceCono.Text)
+    End Sub
+
+    <Fact>
+    Public Sub PideLosCamposYUnaNuevaVersionYNoRepiteReferencia()
+        Dim lista = AbrirLista()
+        Con(Sub() lista.cmdModif.PerformClick(),
+            Sub(f)
+                Dim ficha = DirectCast(f, frmPrediccion)
+                ficha.cmdAceptar.PerformClick()
+                ficha.txtVersPred.Text = "2"
+                ficha.cmdAceptar.PerformClick()
+            End Sub, Pulsar(DialogResult.OK))
+        Assert.Equal({Texto("NOVERSI"), Texto("UPDATEOK"), Texto("UPDATEOK")}, Mensajes)
+        Assert.Equal(2L, CType(lista.grdPrediccion.DataSource, DataTable).Rows(0)("qnu_Version"))
+
+        Mensajes.Clear()
+        Con(Sub() lista.cmdCopiar.PerformClick(),
+            Sub(f)
+                Dim ficha = DirectCast(f, frmPrediccion)
+                ficha.txtVersPred.Text = ""
+                ficha.cmdAceptar.PerformClick()
+                ficha.txtVersPred.Text = "1"
+                ficha.cmdAceptar.PerformClick()
+                f.DialogResult = DialogResult.Cancel
+            End Sub, Pulsar(DialogResult.OK), Pulsar(DialogResult.OK))
+        Assert.Equal({Texto("REQUERIDO"), Texto("REFDUPLI")}, Mensajes)
+        Assert.Equal({"P0"}, Filas(lista.grdPrediccion))
+    End Sub
+
+    <Fact>
+    Public Sub EliminarPreguntaAntes()
+        Dim lista = AbrirLista()
+        Con(Sub() lista.cmdEliminar.PerformClick(), Sub(f) DirectCast(f, frmPrediccion).cmdAceptar.PerformClick(), Pulsar(DialogResult.No))
+        Assert.Equal({"P0"}, Filas(lista.grdPrediccion))
+        Con(Sub() lista.cmdEliminar.PerformClick(), Sub(f) DirectCast(f, frmPrediccion).cmdAceptar.PerformClick(), Pulsar(DialogResult.Yes))
+        Assert.Equal({Texto("AVISOELIMINAR"), Texto("AVISOELIMINAR"), Texto("DELETEOK")}, Mensajes)
+        Assert.Empty(Filas(lista.grdPrediccion))
+    End Sub
+
+    <Fact>
+    Public Sub ElAltaRapidaAnadeElTractorYLoElige()
+        Dim ventana = Principal()
+        Dim elegido As String = "", peso As String = ""
+        Con(Sub() ventana.toolCrearPrediccion.PerformClick(),
+            Sub(f)
+                Dim ficha = DirectCast(f, frmPrediccion)
+                ficha.cmdBuscar.PerformClick()
+                elegido = ficha.cmbRefTractor.Text
+                peso = ficha.txtPesEjeTra.Text
+                f.DialogResult = DialogResult.Cancel
+            End Sub,
+            Sub(f)
+                Dim tractor = DirectCast(f, frmTractores)
+                tractor.txtRefer.Text = "T9"
+                tractor.txtPesEjeTra.Text = "4000"
+                tractor.txtPesEjeDel.Text = "2000"
+                tractor.txtBatalla.Text = "2.5"
+                tractor.txtAltEng.Text = "0.6"
+                tractor.txtRelMeca.Text = "1"
+                tractor.cmdAceptar.PerformClick()
+            End Sub)
+        Assert.Equal("T9", elegido)
+        Assert.Equal("4000", peso)
+    End Sub
+
+End Class
