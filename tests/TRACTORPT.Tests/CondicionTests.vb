@@ -66,4 +66,18 @@ Public Class CondicionTests
         Assert.Equal({"C1 "}, Filas(lista.grdCondiciones))
     End Sub
 
+    <Fact>
+    Public Sub ExportaLaListaAExcel()
+        Dim lista = AbrirLista()
+        Con(Sub() lista.cmdAñadir.PerformClick(), Rellenar("C1"))
+        lista.cmdExcel.PerformClick()
+        Dim libro = Salida.ToString()
+        Assert.Contains("Excel: workbook added from template ", libro)
+        Assert.Contains("Exportar.xlt", libro)
+        For Each celda In {"(1, 1) = cod_referencia", "(1, 2) = qnu_IndCono", "(1, 4) = txt_descripcion", "(2, 1) = C1 ", "(2, 2) = 800", "(2, 3) = 1500"}
+            Assert.Contains("Excel: cell " & celda & Environment.NewLine, libro)
+        Next
+        Assert.DoesNotContain("(3, 1)", libro)
+    End Sub
+
 End Class
