@@ -8,7 +8,11 @@ cd tests/TRACTORPT.Tests/bin/Debug
 salida=$(mktemp)
 estado=0
 HOME=$(mktemp -d) MONO_IOMAP=all xvfb-run -a mono xunit.console.exe TRACTORPT.Tests.dll -parallel none -noappdomain "$@" 2>&1 | tee "$salida" || estado=$?
-resumen=$(grep -o 'Total: [0-9]*, Errors: [0-9]*, Failed: [0-9]*' "$salida" | tail -1)
+resumen=$(grep -o 'Total: [0-9]*, Errors: [0-9]*, Failed: [0-9]*' "$salida" | tail -1 || true)
+if [ -z "$resumen" ]; then
+    echo "The test runner ended without its summary (exit $estado)."
+    exit 1
+fi
 total=$(echo "$resumen" | sed -E 's/Total: ([0-9]+).*/\1/')
 fallos=$(echo "$resumen" | sed -E 's/.*Errors: ([0-9]+), Failed: ([0-9]+)/\1 + \2/')
 echo "$((total - (fallos))) passed, $((fallos)) failed"

@@ -22,8 +22,8 @@ Public MustInherit Class Entorno
         AppDomain.CurrentDomain.SetData("DataDirectory", Carpeta)
         SaveSetting("TRACTOR_PT", "Configuracion", "Idioma", "CASTELLANO")
         SaveSetting("TRACTOR_PT", "Configuracion", "BBDD", BaseDatos)
-        Console.SetOut(Salida)
         Assert.True(InicioAplicacion())
+        Console.SetOut(Salida)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
