@@ -5,10 +5,10 @@
 ''' condition (cone index 800, pull 1500 kg) give the expected results, worked out by hand from
 ''' the formulas of frmPrediccion.3 to .5.
 ''' </summary>
-Public Class PrediccionTests
+Public MustInherit Class PrediccionBase
     Inherits Entorno
 
-    Public Sub New()
+    Protected Sub New()
         Sql("INSERT INTO Tractores (cod_referencia, cod_modelo, qnu_potencia, qnu_PesEjeTra, qnu_PesEjeDel, qnu_PesEstTot, qnu_Batalla, qnu_AltEngan, qnu_AbsCentMas, qnu_RelMecani) VALUES (?,?,?,?,?,?,?,?,?,?)",
             "T1", "M1", 100, 3000, 2000, 5000, 2.5, 0.6, 1, 1.2)
         Sql("INSERT INTO NeumatiTra (cod_referencia, cod_modelo, qnu_anchobalon, qnu_diameLlanta, qnu_pulgadas, qnu_diameSinCar, qnu_radioEst, qnu_radioRod, qnu_PesoMax) VALUES (?,?,?,?,?,?,?,?,?)",
@@ -19,7 +19,7 @@ Public Class PrediccionTests
     End Sub
 
     ' Chooses the records, the theory and the traction, as a user picks them from the lists.
-    Private Shared Sub Elegir(ficha As frmPrediccion, teoria As String, traccion As String)
+    Protected Shared Sub Elegir(ficha As frmPrediccion, teoria As String, traccion As String)
         ficha.cmbRefTractor.SelectedItem = "T1"
         ficha.cmbRefNeuTra.SelectedItem = "NT1 "
         ficha.cmbRefNeuDel.SelectedItem = "ND1 "
@@ -27,6 +27,11 @@ Public Class PrediccionTests
         ficha.cmbTeoriaPred.SelectedItem = TituloTeoria(teoria, m_Idioma)
         ficha.cmbTraccPred.SelectedItem = TituloTraccion(traccion, m_Idioma)
     End Sub
+
+End Class
+
+Public Class PrediccionTests
+    Inherits PrediccionBase
 
     ' Opens Crear Predicción from the main window and runs respuesta on the form.
     Private Sub Crear(respuesta As Action(Of frmPrediccion), ParamArray otras() As Action(Of Form))
@@ -131,16 +136,9 @@ Public Class PrediccionTests
 End Class
 
 Public Class PrediccionListaTests
-    Inherits Entorno
+    Inherits PrediccionBase
 
     Public Sub New()
-        Sql("INSERT INTO Tractores (cod_referencia, cod_modelo, qnu_potencia, qnu_PesEjeTra, qnu_PesEjeDel, qnu_PesEstTot, qnu_Batalla, qnu_AltEngan, qnu_AbsCentMas, qnu_RelMecani) VALUES (?,?,?,?,?,?,?,?,?,?)",
-            "T1", "M1", 100, 3000, 2000, 5000, 2.5, 0.6, 1, 1.2)
-        Sql("INSERT INTO NeumatiTra (cod_referencia, cod_modelo, qnu_anchobalon, qnu_diameLlanta, qnu_pulgadas, qnu_diameSinCar, qnu_radioEst, qnu_radioRod, qnu_PesoMax) VALUES (?,?,?,?,?,?,?,?,?)",
-            "NT1 ", "R", 0.5, 0.9652, 38, 1.8, 0.7, 0.8, 3000)
-        Sql("INSERT INTO NeumatiDel (cod_referencia, cod_modelo, qnu_anchobalon, qnu_diameLlanta, qnu_pulgadas, qnu_diameSinCar, qnu_radioEst, qnu_radioRod, qnu_PesoMax) VALUES (?,?,?,?,?,?,?,?,?)",
-            "ND1 ", "F", 0.3, 0.6096, 24, 1.2, 0.5, 0.55, 2000)
-        Sql("INSERT INTO Condiciones (cod_referencia, qnu_IndCono, qnu_TracHor) VALUES (?,?,?)", "C1 ", 800, 1500)
         ' A stored prediction with every result at 0, as the program saves one.
         Sql("INSERT INTO Predicciones VALUES (?,?,?,?,?,?,?," & String.Join(",", Enumerable.Repeat("0", 26)) & ",1)",
             "P0", "T1", "NT1 ", "ND1 ", "C1 ", "CNORI", "SIMPLE")
@@ -175,12 +173,7 @@ Public Class PrediccionListaTests
         Con(Sub() lista.cmdAñadir.PerformClick(),
             Sub(f)
                 Dim ficha = DirectCast(f, frmPrediccion)
-                ficha.cmbRefTractor.SelectedItem = "T1"
-                ficha.cmbRefNeuTra.SelectedItem = "NT1 "
-                ficha.cmbRefNeuDel.SelectedItem = "ND1 "
-                ficha.cmbRefCondi.SelectedItem = "C1 "
-                ficha.cmbTeoriaPred.SelectedItem = TituloTeoria("BN", m_Idioma)
-                ficha.cmbTraccPred.SelectedItem = TituloTraccion("DOBLE", m_Idioma)
+                Elegir(ficha, "BN", "DOBLE")
                 ficha.txtReferencia.Focus()
                 referencia = ficha.txtReferencia.Text
                 ficha.txtReferencia.Text = "P1"
