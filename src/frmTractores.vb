@@ -105,11 +105,13 @@ Public Class frmTractores
 
     Private Sub txtPesEjeTra_TextChanged(sender As Object, e As EventArgs) Handles txtPesEjeTra.TextChanged
         txtPesTot.Text = ""
+        txtCentMasa.Text = ""
 
         If txtPesEjeDel.Text <> "" And txtPesEjeTra.Text <> "" Then
             ' Decimal.Parse follows the current culture's decimal separator.
             txtPesTot.Text = Decimal.Parse(txtPesEjeDel.Text) + Decimal.Parse(txtPesEjeTra.Text)
         End If
+        txtBatalla_TextChanged(sender, e)
 
     End Sub
 

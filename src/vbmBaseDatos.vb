@@ -242,10 +242,11 @@ Module vbmBaseDatos
                         myDataGrid.Select()
                     Else
 
-                        ' indexReferencia also clears the selection of every row, so only the row
-                        ' selected next stays highlighted.
+                        ' indexReferencia also clears the selection of every row; the row found
+                        ' becomes the current one, so only it stays highlighted.
                         INDICE = indexReferencia(myDataGrid, txtRefSelected)
 
+                        myDataGrid.CurrentCell = myDataGrid.Rows(INDICE).Cells(0)
                         myDataGrid.Rows(INDICE).Selected = True
 
                         myDataGrid.Select()
@@ -288,8 +289,7 @@ Module vbmBaseDatos
 
             dataGV.Rows.Item(rec).Selected = False
 
-            ' Trimming both sides lets a stored "R1 " match a typed "R1"; the tyre and condition
-            ' inserts store the reference with a space appended.
+            ' Trimming both sides lets a stored "R1 " match a typed "R1".
             If Trim(CType(dataGV.Rows(rec).Cells(0).Value, String)) = Trim(txtRefSelected) Then
 
                 INDICE = rec
@@ -1697,9 +1697,7 @@ Module vbmBaseDatos
 
         Dim Comando As New OleDbCommand
 
-        ' The reference is stored with one space appended after the comma replacement, so "R1" is
-        ' stored as "R1 ".
-        Comando.Parameters.AddWithValue("?", AnulaComma(m_frm.txtRef.Text) & " ")
+        Comando.Parameters.AddWithValue("?", AnulaComma(m_frm.txtRef.Text))
         Comando.Parameters.AddWithValue("?", AnulaComma(m_frm.txtTipo.Text))
         Comando.Parameters.AddWithValue("?", AnulaComma(m_frm.txtMarca.Text))
         Comando.Parameters.AddWithValue("?", AnulaComma(m_frm.txtModelo.Text))
@@ -1858,8 +1856,7 @@ Module vbmBaseDatos
 
         Dim Comando As New OleDbCommand
 
-        ' As in the rear-tyre insert, the reference is stored with one space appended.
-        Comando.Parameters.AddWithValue("?", AnulaComma(m_frm.txtRef.Text) & " ")
+        Comando.Parameters.AddWithValue("?", AnulaComma(m_frm.txtRef.Text))
         Comando.Parameters.AddWithValue("?", AnulaComma(m_frm.txtTipo.Text))
         Comando.Parameters.AddWithValue("?", AnulaComma(m_frm.txtMarca.Text))
         Comando.Parameters.AddWithValue("?", AnulaComma(m_frm.txtModelo.Text))
@@ -2013,8 +2010,7 @@ Module vbmBaseDatos
 
         Dim Comando As New OleDbCommand
 
-        ' As in the tyre inserts, the reference is stored with one space appended.
-        Comando.Parameters.AddWithValue("?", AnulaComma(m_frm.txtRef.Text) & " ")
+        Comando.Parameters.AddWithValue("?", AnulaComma(m_frm.txtRef.Text))
         Comando.Parameters.AddWithValue("?", Val(DecimalPoint(m_frm.txtIndCono.Text)))
         Comando.Parameters.AddWithValue("?", Val(DecimalPoint(m_frm.txtFuerTracHor.Text)))
         Comando.Parameters.AddWithValue("?", AnulaComma(m_frm.txtDescr.Text))

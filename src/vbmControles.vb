@@ -408,11 +408,10 @@ Err_Habilitar:
 
     ''' <summary>
     ''' Opens a visible Excel with a new workbook based on Plantillas\Exportar.xlt beside the
-    ''' executable, then copies the grid cell by cell. Row 1 holds the captions of the DataSource
-    ''' columns and the data starts at row 2. grd.DataSource must be a table that exposes Columns of
-    ''' DataColumn and Rows. Grid rows and columns are read by the same indexes as the data source,
-    ''' so their order must match. Any error shows its description and leaves Excel open with
-    ''' whatever was already written.
+    ''' executable, then copies the grid cell by cell. Row 1 holds, over each grid column, the
+    ''' caption of the DataSource column that its DataPropertyName names, and the data starts at
+    ''' row 2. grd.DataSource must be a table that exposes Columns of DataColumn and Rows. Any
+    ''' error shows its description and leaves Excel open with whatever was already written.
     ''' </summary>
     Public Sub Exportar_Excel(ByVal grd As System.Windows.Forms.DataGridView)
 
@@ -435,13 +434,13 @@ Err_Habilitar:
         xlApp.Visible = True
         xlApp.Workbooks.Add(Libro)
 
-        NumCols = grd.DataSource.Columns.Count
+        NumCols = grd.Columns.Count
         NumRows = grd.DataSource.Rows.Count
 
         For col = 0 To NumCols - 1
             Dim Cabecera As DataColumn
             Dim NombreCampo As String
-            Cabecera = grd.DataSource.Columns.Item(col)
+            Cabecera = grd.DataSource.Columns.Item(grd.Columns(col).DataPropertyName)
             NombreCampo = Cabecera.Caption
             ' Cells with no sheet given refer to the active sheet of the workbook just added.
             xlApp.Cells(1, col + 1).Value = NombreCampo

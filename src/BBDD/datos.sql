@@ -51,12 +51,12 @@ INSERT INTO Mensajes (cod_mensaje, cod_idioma, des_mensaje) VALUES
 ('UPDATEOK', 'INGLES', 'Record updated.');
 
 INSERT INTO LisTeoria (cod_referencia, des_titulo, cod_idioma, cod_orden) VALUES
-('CNORI', 'Número de cono original', 'CASTELLANO', 1),
-('CNMOD', 'Número de cono modificado', 'CASTELLANO', 2),
+('CNORI', 'CN original', 'CASTELLANO', 1),
+('CNMOD', 'CN modificado', 'CASTELLANO', 2),
 ('MN', 'MN', 'CASTELLANO', 3),
 ('BN', 'BN', 'CASTELLANO', 4),
-('CNORI', 'Original cone number', 'INGLES', 1),
-('CNMOD', 'Modified cone number', 'INGLES', 2),
+('CNORI', 'Original CN', 'INGLES', 1),
+('CNMOD', 'Modified CN', 'INGLES', 2),
 ('MN', 'MN', 'INGLES', 3),
 ('BN', 'BN', 'INGLES', 4);
 

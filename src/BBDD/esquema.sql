@@ -1,6 +1,6 @@
 -- Schema of "DBTraccion con Datos.mdb", an SQLite file read through the OLE DB stand-in.
 -- Numbers are DOUBLE so that they read back as Double, as from the Access file. References compare
--- as Jet compares them, without trailing spaces (the tyre and condition inserts append one).
+-- as Jet compares them, without trailing spaces.
 
 CREATE TABLE Tractores (
     cod_referencia TEXT COLLATE RTRIM PRIMARY KEY, cod_modelo TEXT, qnu_potencia DOUBLE, qnu_PesEjeTra DOUBLE,
@@ -22,9 +22,14 @@ CREATE TABLE NeumatiDel (
 CREATE TABLE Condiciones (
     cod_referencia TEXT COLLATE RTRIM PRIMARY KEY, qnu_IndCono DOUBLE, qnu_TracHor DOUBLE, txt_descripcion TEXT);
 
+-- Its text fields have the sizes of the program's DataSet and, as with Jet, refuse a longer value.
 CREATE TABLE Predicciones (
-    cod_referencia TEXT COLLATE RTRIM PRIMARY KEY, cod_RefTrac TEXT COLLATE RTRIM, cod_RefNeuTra TEXT COLLATE RTRIM, cod_RefNeuDel TEXT COLLATE RTRIM,
-    cod_RefCondi TEXT COLLATE RTRIM, xti_TipTeoria TEXT, xti_TipTracc TEXT,
+    cod_referencia TEXT(50) COLLATE RTRIM PRIMARY KEY CHECK (length(cod_referencia) <= 50),
+    cod_RefTrac TEXT(50) COLLATE RTRIM CHECK (length(cod_RefTrac) <= 50),
+    cod_RefNeuTra TEXT(50) COLLATE RTRIM CHECK (length(cod_RefNeuTra) <= 50),
+    cod_RefNeuDel TEXT(50) COLLATE RTRIM CHECK (length(cod_RefNeuDel) <= 50),
+    cod_RefCondi TEXT(50) COLLATE RTRIM CHECK (length(cod_RefCondi) <= 50),
+    xti_TipTeoria TEXT(50) CHECK (length(xti_TipTeoria) <= 50), xti_TipTracc TEXT(50) CHECK (length(xti_TipTracc) <= 50),
     qnu_NumCar_CN1 DOUBLE, qnu_NumCar_CN2 DOUBLE, qnu_Coefi_BN1 DOUBLE, qnu_Coefi_BN2 DOUBLE,
     qnu_Coefi_MN1 DOUBLE, qnu_Coefi_MN2 DOUBLE, qnu_ResiRod_RK1 DOUBLE, qnu_ResiRod_RK2 DOUBLE,
     qnu_PariRod_Mk DOUBLE, qnu_Deslizam_D DOUBLE, qnu_Deslizam_D2 DOUBLE, qnu_CoefTrac_mut DOUBLE,

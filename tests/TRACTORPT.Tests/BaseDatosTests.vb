@@ -3,17 +3,17 @@ Public Class BaseDatosTests
 
     <Fact>
     Public Sub LasListasDeTeoriasYTraccionesSeTraducenEnAmbosSentidos()
-        Assert.Equal(2, OrdenTeoria("Número de cono modificado", "CASTELLANO"))
-        Assert.Equal(2, OrdenTeoria("Modified cone number", "INGLES"))
-        Assert.Equal(-1, OrdenTeoria("Modified cone number", "CASTELLANO"))
+        Assert.Equal(2, OrdenTeoria("CN modificado", "CASTELLANO"))
+        Assert.Equal(2, OrdenTeoria("Modified CN", "INGLES"))
+        Assert.Equal(-1, OrdenTeoria("Modified CN", "CASTELLANO"))
         Assert.Equal(2, OrdenTipoTraccion("Double", "INGLES"))
-        Assert.Equal("CNMOD", ReferenciaTeoria("Modified cone number", "INGLES"))
-        Assert.Equal("Número de cono modificado", TituloTeoria("CNMOD", "CASTELLANO"))
+        Assert.Equal("CNMOD", ReferenciaTeoria("Modified CN", "INGLES"))
+        Assert.Equal("CN modificado", TituloTeoria("CNMOD", "CASTELLANO"))
         Assert.Equal("DOBLE", ReferenciaTraccion("Doble", "CASTELLANO"))
         Assert.Equal("Double", TituloTraccion("DOBLE", "INGLES"))
         Dim teorias As New ComboBox()
         CargarCombo("TeoriaPred", "INGLES", teorias)
-        Assert.Equal({"BN", "MN", "Modified cone number", "Original cone number"}, teorias.Items.Cast(Of Object).Select(Function(i) CStr(i)))
+        Assert.Equal({"BN", "MN", "Modified CN", "Original CN"}, teorias.Items.Cast(Of Object).Select(Function(i) CStr(i)))
         Dim titulo = "sin cambiar"
         Assert.False(RegIdioma("MDITraccion", "mnuArchivo", 1, "mnu", "INGLES", titulo))
         Assert.Equal("sin cambiar", titulo)

@@ -21,7 +21,7 @@ Public Class CondicionTests
     Public Sub AnadeConsultaCopiaModificaYElimina()
         Dim lista = AbrirLista()
         Con(Sub() lista.cmdAñadir.PerformClick(), Rellenar("C1"))
-        Assert.Equal({"C1 "}, Filas(lista.grdCondiciones))
+        Assert.Equal({"C1"}, Filas(lista.grdCondiciones))
 
         Dim leido As String = ""
         Con(Sub() lista.cmdConsul.PerformClick(), Sub(f)
@@ -34,25 +34,23 @@ Public Class CondicionTests
                                                        DirectCast(f, frmCondiciones).txtRef.Text = "C2"
                                                        DirectCast(f, frmCondiciones).cmdAceptar.PerformClick()
                                                    End Sub)
-        Assert.Equal({"C1 ", "C2 "}, Filas(lista.grdCondiciones))
+        Assert.Equal({"C1", "C2"}, Filas(lista.grdCondiciones))
 
-        lista.grdCondiciones.CurrentCell = lista.grdCondiciones.Rows(1).Cells(0)
         Con(Sub() lista.cmdModif.PerformClick(), Sub(f)
                                                      DirectCast(f, frmCondiciones).txtFuerTracHor.Text = "2000"
                                                      DirectCast(f, frmCondiciones).cmdAceptar.PerformClick()
                                                  End Sub)
         Assert.Equal(2000.0, CType(lista.grdCondiciones.DataSource, DataTable).Rows(1)("qnu_TracHor"))
 
-        lista.grdCondiciones.CurrentCell = lista.grdCondiciones.Rows(1).Cells(0)
         Con(Sub() lista.cmdEliminar.PerformClick(), Sub(f) DirectCast(f, frmCondiciones).cmdAceptar.PerformClick(), Pulsar(DialogResult.Yes))
-        Assert.Equal({"C1 "}, Filas(lista.grdCondiciones))
+        Assert.Equal({"C1"}, Filas(lista.grdCondiciones))
     End Sub
 
     <Fact>
     Public Sub NoEliminaUnaCondicionQueUsaUnaPrediccionNiRepiteReferencia()
         Dim lista = AbrirLista()
         Con(Sub() lista.cmdAñadir.PerformClick(), Rellenar("C1"))
-        Sql("INSERT INTO Predicciones (cod_referencia, cod_RefCondi) VALUES (?, ?)", "P1", "C1 ")
+        Sql("INSERT INTO Predicciones (cod_referencia, cod_RefCondi) VALUES (?, ?)", "P1", "C1")
         Mensajes.Clear()
         Con(Sub() lista.cmdEliminar.PerformClick(), Sub(f)
                                                         DirectCast(f, frmCondiciones).cmdAceptar.PerformClick()
@@ -63,7 +61,7 @@ Public Class CondicionTests
                                                       f.Close()
                                                   End Sub, Pulsar(DialogResult.OK))
         Assert.Equal({Texto("REFPREDIC"), Texto("REFDUPLI")}, Mensajes)
-        Assert.Equal({"C1 "}, Filas(lista.grdCondiciones))
+        Assert.Equal({"C1"}, Filas(lista.grdCondiciones))
     End Sub
 
     <Fact>
@@ -74,7 +72,7 @@ Public Class CondicionTests
         Dim libro = Salida.ToString()
         Assert.Contains("Excel: workbook added from template ", libro)
         Assert.Contains("Exportar.xlt", libro)
-        For Each celda In {"(1, 1) = cod_referencia", "(1, 2) = qnu_IndCono", "(1, 4) = txt_descripcion", "(2, 1) = C1 ", "(2, 2) = 800", "(2, 3) = 1500"}
+        For Each celda In {"(1, 1) = cod_referencia", "(1, 2) = qnu_IndCono", "(1, 4) = txt_descripcion", "(2, 1) = C1", "(2, 2) = 800", "(2, 3) = 1500"}
             Assert.Contains("Excel: cell " & celda & Environment.NewLine, libro)
         Next
         Assert.DoesNotContain("(3, 1)", libro)

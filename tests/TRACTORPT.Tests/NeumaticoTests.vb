@@ -20,7 +20,7 @@ Public MustInherit Class NeumaticoTests
     End Function
 
     ' Fills the tyre form and accepts it.
-    Private Shared Function Rellenar(referencia As String, Optional modelo As String = "M", Optional radioEstatico As String = "0.7") As Action(Of Form)
+    Friend Shared Function Rellenar(referencia As String, Optional modelo As String = "M", Optional radioEstatico As String = "0.7") As Action(Of Form)
         Return Sub(f As Form)
                    Campo(f, "txtRef").Text = referencia
                    Campo(f, "txtTipo").Text = "RADIAL"
@@ -42,7 +42,7 @@ Public MustInherit Class NeumaticoTests
         Dim lista As Form = AbrirLista()
         Con(Sub() Boton(lista, "cmdAñadir"), Rellenar("N1"))
         Dim rejilla = RejillaDe(lista)
-        Assert.Equal({"N1 "}, Filas(rejilla))
+        Assert.Equal({"N1"}, Filas(rejilla))
 
         Dim leido As String = ""
         Con(Sub() Boton(lista, "cmdConsul"), Sub(f As Form)
@@ -55,9 +55,8 @@ Public MustInherit Class NeumaticoTests
                                                        Campo(f, "txtRef").Text = "N2"
                                                        Boton(f, "cmdAceptar")
                                                    End Sub)
-        Assert.Equal({"N1 ", "N2 "}, Filas(rejilla))
+        Assert.Equal({"N1", "N2"}, Filas(rejilla))
 
-        rejilla.CurrentCell = rejilla.Rows(1).Cells(0)
         Con(Sub() Boton(lista, "cmdModif"), Sub(f As Form)
                                                      Campo(f, "txtModelo").Text = "M2"
                                                      Boton(f, "cmdAceptar")
@@ -65,10 +64,9 @@ Public MustInherit Class NeumaticoTests
         Assert.Equal("M2", CType(rejilla.DataSource, DataTable).Rows(1)("cod_modelo"))
 
         Mensajes.Clear()
-        rejilla.CurrentCell = rejilla.Rows(1).Cells(0)
         Con(Sub() Boton(lista, "cmdEliminar"), Sub(f As Form) Boton(f, "cmdAceptar"), Pulsar(DialogResult.Yes))
         Assert.Equal({Texto("AVISOELIMINAR"), Texto("DELETEOK")}, Mensajes)
-        Assert.Equal({"N1 "}, Filas(rejilla))
+        Assert.Equal({"N1"}, Filas(rejilla))
     End Sub
 
     <Fact>
@@ -86,21 +84,21 @@ Public MustInherit Class NeumaticoTests
                 f.Close()
             End Sub, Pulsar(DialogResult.OK), Pulsar(DialogResult.OK), Pulsar(DialogResult.OK), Pulsar(DialogResult.OK))
         Assert.Equal({Texto("ERRDIAMETRO"), Texto("ERRRADIO"), Texto("REFDUPLI"), Texto("REQUERIDO")}, Mensajes)
-        Assert.Equal({"N1 "}, Filas(RejillaDe(lista)))
+        Assert.Equal({"N1"}, Filas(RejillaDe(lista)))
     End Sub
 
     <Fact>
     Public Sub NoEliminaUnNeumaticoQueUsaUnaPrediccion()
         Dim lista As Form = AbrirLista()
         Con(Sub() Boton(lista, "cmdAñadir"), Rellenar("N1"))
-        Sql("INSERT INTO Predicciones (cod_referencia, " & CampoPrediccion & ") VALUES (?, ?)", "P1", "N1 ")
+        Sql("INSERT INTO Predicciones (cod_referencia, " & CampoPrediccion & ") VALUES (?, ?)", "P1", "N1")
         Mensajes.Clear()
         Con(Sub() Boton(lista, "cmdEliminar"), Sub(f As Form)
                                                         Boton(f, "cmdAceptar")
                                                         f.Close()
                                                     End Sub, Pulsar(DialogResult.OK))
         Assert.Equal({Texto("REFPREDIC")}, Mensajes)
-        Assert.Equal({"N1 "}, Filas(RejillaDe(lista)))
+        Assert.Equal({"N1"}, Filas(RejillaDe(lista)))
     End Sub
 
     <Fact>
@@ -112,7 +110,7 @@ Public MustInherit Class NeumaticoTests
         Campo(lista, "txtReferencia").Text = "N1"
         Campo(lista, "txtModelo").Text = "GAM"
         Boton(lista, "cmdBuscar")
-        Assert.Equal({"N1 ", "N3 "}, Filas(RejillaDe(lista)))
+        Assert.Equal({"N1", "N3"}, Filas(RejillaDe(lista)))
         Boton(lista, "cmdLimpiar")
         Campo(lista, "txtMarca").Text = "ZZZ"
         Boton(lista, "cmdBuscar")

@@ -12,18 +12,18 @@ Public MustInherit Class PrediccionBase
         Sql("INSERT INTO Tractores (cod_referencia, cod_modelo, qnu_potencia, qnu_PesEjeTra, qnu_PesEjeDel, qnu_PesEstTot, qnu_Batalla, qnu_AltEngan, qnu_AbsCentMas, qnu_RelMecani) VALUES (?,?,?,?,?,?,?,?,?,?)",
             "T1", "M1", 100, 3000, 2000, 5000, 2.5, 0.6, 1, 1.2)
         Sql("INSERT INTO NeumatiTra (cod_referencia, cod_modelo, qnu_anchobalon, qnu_diameLlanta, qnu_pulgadas, qnu_diameSinCar, qnu_radioEst, qnu_radioRod, qnu_PesoMax) VALUES (?,?,?,?,?,?,?,?,?)",
-            "NT1 ", "R", 0.5, 0.9652, 38, 1.8, 0.7, 0.8, 3000)
+            "NT1", "R", 0.5, 0.9652, 38, 1.8, 0.7, 0.8, 3000)
         Sql("INSERT INTO NeumatiDel (cod_referencia, cod_modelo, qnu_anchobalon, qnu_diameLlanta, qnu_pulgadas, qnu_diameSinCar, qnu_radioEst, qnu_radioRod, qnu_PesoMax) VALUES (?,?,?,?,?,?,?,?,?)",
-            "ND1 ", "F", 0.3, 0.6096, 24, 1.2, 0.5, 0.55, 2000)
-        Sql("INSERT INTO Condiciones (cod_referencia, qnu_IndCono, qnu_TracHor) VALUES (?,?,?)", "C1 ", 800, 1500)
+            "ND1", "F", 0.3, 0.6096, 24, 1.2, 0.5, 0.55, 2000)
+        Sql("INSERT INTO Condiciones (cod_referencia, qnu_IndCono, qnu_TracHor) VALUES (?,?,?)", "C1", 800, 1500)
     End Sub
 
     ' Chooses the records, the theory and the traction, as a user picks them from the lists.
     Protected Shared Sub Elegir(ficha As frmPrediccion, teoria As String, traccion As String)
         ficha.cmbRefTractor.SelectedItem = "T1"
-        ficha.cmbRefNeuTra.SelectedItem = "NT1 "
-        ficha.cmbRefNeuDel.SelectedItem = "ND1 "
-        ficha.cmbRefCondi.SelectedItem = "C1 "
+        ficha.cmbRefNeuTra.SelectedItem = "NT1"
+        ficha.cmbRefNeuDel.SelectedItem = "ND1"
+        ficha.cmbRefCondi.SelectedItem = "C1"
         ficha.cmbTeoriaPred.SelectedItem = TituloTeoria(teoria, m_Idioma)
         ficha.cmbTraccPred.SelectedItem = TituloTraccion(traccion, m_Idioma)
     End Sub
@@ -83,8 +83,8 @@ Public Class PrediccionTests
         Crear(Sub(ficha)
                   ficha.cmbRefTractor.SelectedItem = "T1"
                   ficha.cmbRefNeuTra.Text = "NO EXISTE"
-                  ficha.cmbRefNeuDel.SelectedItem = "ND1 "
-                  ficha.cmbRefCondi.SelectedItem = "C1 "
+                  ficha.cmbRefNeuDel.SelectedItem = "ND1"
+                  ficha.cmbRefCondi.SelectedItem = "C1"
                   ficha.cmbTeoriaPred.SelectedItem = TituloTeoria("CNORI", m_Idioma)
                   ficha.cmbTraccPred.SelectedItem = TituloTraccion("SIMPLE", m_Idioma)
                   ficha.txtReferencia.Text = "P1"
@@ -141,7 +141,7 @@ Public Class PrediccionListaTests
     Public Sub New()
         ' A stored prediction with every result at 0, as the program saves one.
         Sql("INSERT INTO Predicciones VALUES (?,?,?,?,?,?,?," & String.Join(",", Enumerable.Repeat("0", 26)) & ",1)",
-            "P0", "T1", "NT1 ", "ND1 ", "C1 ", "CNORI", "SIMPLE")
+            "P0", "T1", "NT1", "ND1", "C1", "CNORI", "SIMPLE")
     End Sub
 
     Private Function AbrirLista() As frmListPredic
@@ -181,12 +181,11 @@ Public Class PrediccionListaTests
                 ficha.cmdEXEPrediccion.PerformClick()
                 ficha.cmdAceptar.PerformClick()
             End Sub)
-        Assert.Equal("T1-NT1 -ND1 -C1 -BN-Doble", referencia)
+        Assert.Equal("T1-NT1-ND1-C1-BN-Doble", referencia)
         Assert.Equal({Texto("INSERTOK"), Texto("UPDATEOK")}, Mensajes)
         Assert.Equal({"P0", "P1"}, Filas(lista.grdPrediccion))
 
         Dim leida As frmPrediccion = Nothing
-        lista.grdPrediccion.CurrentCell = lista.grdPrediccion.Rows(1).Cells(0)
         Con(Sub() lista.cmdConsul.PerformClick(), Sub(f)
                                                       leida = DirectCast(f, frmPrediccion)
                                                       Assert.False(leida.cmdEXEPrediccion.Visible)
@@ -242,15 +241,18 @@ Public Class PrediccionListaTests
     End Sub
 
     <Fact>
-    Public Sub ElAltaRapidaAnadeElTractorYLoElige()
+    Public Sub ElAltaRapidaAnadeElTractorYElNeumaticoYLosElige()
         Dim ventana = Principal()
-        Dim elegido As String = "", peso As String = ""
+        Dim elegido As String = "", peso As String = "", neumatico As Object = Nothing, balon As String = ""
         Con(Sub() ventana.toolCrearPrediccion.PerformClick(),
             Sub(f)
                 Dim ficha = DirectCast(f, frmPrediccion)
                 ficha.cmdBuscar.PerformClick()
                 elegido = ficha.cmbRefTractor.Text
                 peso = ficha.txtPesEjeTra.Text
+                ficha.Button1.PerformClick()
+                neumatico = ficha.cmbRefNeuTra.SelectedItem
+                balon = ficha.txtBalon1.Text
                 f.DialogResult = DialogResult.Cancel
             End Sub,
             Sub(f)
@@ -262,9 +264,51 @@ Public Class PrediccionListaTests
                 tractor.txtAltEng.Text = "0.6"
                 tractor.txtRelMeca.Text = "1"
                 tractor.cmdAceptar.PerformClick()
-            End Sub)
+            End Sub,
+            NeumaticoTests.Rellenar("NT9"))
         Assert.Equal("T9", elegido)
         Assert.Equal("4000", peso)
+        Assert.Equal("NT9", neumatico)
+        Assert.Equal("0.5", balon)
+    End Sub
+
+    <Fact>
+    Public Sub RechazaUnaReferenciaDeMasDe50YLaListaSigueAbriendose()
+        Dim lista = AbrirLista()
+        Con(Sub() lista.cmdAñadir.PerformClick(),
+            Sub(f)
+                Dim ficha = DirectCast(f, frmPrediccion)
+                Elegir(ficha, "CNORI", "SIMPLE")
+                ficha.txtReferencia.Text = New String("P"c, 51)
+                ficha.txtVersPred.Text = "1"
+                ficha.cmdEXEPrediccion.PerformClick()
+                ficha.cmdAceptar.PerformClick()
+            End Sub, Pulsar(DialogResult.OK), Pulsar(DialogResult.OK))
+        Assert.StartsWith("INSERT INTO Predicciones", Mensajes(0))
+        Assert.Contains("cod_referencia", Mensajes(1))
+        Dim ventana = DirectCast(lista.MdiParent, MDITraccion)
+        lista.Close()
+        ventana.mnuConPre.PerformClick()
+        Assert.Equal({"P0"}, Filas(ventana.MdiChildren.OfType(Of frmListPredic).Single().grdPrediccion))
+    End Sub
+
+    <Fact>
+    Public Sub ExportaCadaColumnaQueMuestraLaLista()
+        Sql("INSERT INTO Predicciones VALUES (?,?,?,?,?,?,?," & String.Join(",", Enumerable.Range(1, 26)) & ",2)",
+            "P1", "T1", "NT1", "ND1", "C1", "BN", "DOBLE")
+        Dim lista = AbrirLista()
+        Con(Sub() lista.cmdExcel.PerformClick())
+        Assert.Empty(Mensajes)
+        Dim libro = Salida.ToString()
+        Dim tabla = CType(lista.grdPrediccion.DataSource, DataTable)
+        For Each columna As DataGridViewColumn In lista.grdPrediccion.Columns
+            Dim nombre = columna.DataPropertyName
+            Assert.Contains($"Excel: cell (1, {columna.Index + 1}) = {nombre}{Environment.NewLine}", libro)
+            For fila = 0 To 1
+                Assert.Contains($"Excel: cell ({fila + 2}, {columna.Index + 1}) = {tabla.Rows(fila)(nombre)}{Environment.NewLine}", libro)
+            Next
+        Next
+        Assert.DoesNotContain("(1, 23)", libro)
     End Sub
 
 End Class

@@ -52,9 +52,8 @@ Public Class TractorTests
                 ficha.cmdAceptar.PerformClick()
             End Sub)
         Assert.Equal({"T1", "T2"}, Filas(lista.grdTractores))
-        Assert.True(lista.grdTractores.Rows(1).Selected)
+        Assert.Equal({1}, lista.grdTractores.SelectedCells.Cast(Of DataGridViewCell).Select(Function(c) c.RowIndex).Distinct())
 
-        lista.grdTractores.CurrentCell = lista.grdTractores.Rows(1).Cells(0)
         Con(Sub() lista.cmdModif.PerformClick(),
             Sub(f)
                 Dim ficha = DirectCast(f, frmTractores)
@@ -64,7 +63,6 @@ Public Class TractorTests
         Assert.Equal("M2", lista.grdTractores.Rows(1).Cells(1).Value)
 
         Mensajes.Clear()
-        lista.grdTractores.CurrentCell = lista.grdTractores.Rows(1).Cells(0)
         Con(Sub() lista.cmdEliminar.PerformClick(), Sub(f) DirectCast(f, frmTractores).cmdAceptar.PerformClick(), Pulsar(DialogResult.Yes))
         Assert.Equal({Texto("AVISOELIMINAR"), Texto("DELETEOK")}, Mensajes)
         Assert.Equal({"T1"}, Filas(lista.grdTractores))
@@ -80,6 +78,8 @@ Public Class TractorTests
         Assert.Equal(FormatNumber(1, 4), ficha.txtCentMasa.Text)
         ficha.txtBatalla.Text = "3"
         Assert.Equal(FormatNumber(1.2, 4), ficha.txtCentMasa.Text)
+        ficha.txtPesEjeTra.Text = "4000"
+        Assert.Equal(FormatNumber(1, 4), ficha.txtCentMasa.Text)
     End Sub
 
     <Fact>
