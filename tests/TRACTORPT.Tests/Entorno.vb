@@ -33,6 +33,7 @@ Public MustInherit Class Entorno
         Next
         Application.DoEvents()
         Console.SetOut(Consola)
+        IO.Directory.Delete(Carpeta, True)
     End Sub
 
     ''' <summary>
