@@ -64,12 +64,15 @@ Public Class frmCondiciones
                     Call LeeMensaje("AVISOELIMINAR", m_Idioma, l_Mensaje)
                     If MsgBox(l_Mensaje, MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                         Call DELETE_Tabla("Condiciones", txtRef.Text)
+                    Else
+                        Me.Close()
+                        Exit Sub
                     End If
                 End If
             End If
 
             ' Tells the caller the dialog was accepted; it stays False when validation fails, a
-            ' duplicate or in-use reference stops the save, or the user cancels.
+            ' duplicate or in-use reference stops the save, or the user cancels or keeps the record.
             m_OK = True
             Me.Close()
         End If
@@ -91,8 +94,8 @@ Public Class frmCondiciones
     End Sub
 
     Private Sub txtDescr_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtDescr.KeyPress
-        ' Swallows the keystroke once the description holds 255 characters.
-        If (Len(txtDescr.Text) = 255) Then
+        ' Swallows the keystroke, but for Backspace, once the description holds 255 characters.
+        If (Len(txtDescr.Text) = 255) And e.KeyChar <> ControlChars.Back Then
             e.KeyChar = ""
         End If
     End Sub

@@ -49,8 +49,7 @@ Public Class frmConfiguracion
         l_dialogo.RestoreDirectory = True
 
         If l_dialogo.ShowDialog() = DialogResult.OK Then
-            ' The global changes here already, and cancelling the form does not restore it.
-            m_NameBBDD = l_dialogo.FileName
+            ' Only the box changes; Aceptar takes the path into m_NameBBDD.
             txtPathBBDD.Text = l_dialogo.FileName
         End If
     End Sub

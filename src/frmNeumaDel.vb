@@ -87,6 +87,9 @@ Public Class frmNeumaDel
                     LeeMensaje("AVISOELIMINAR", m_Idioma, strTextos)
                     If MsgBox(strTextos, MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                         DELETE_Tabla("NeumatiDel", txtRef.Text)
+                    Else
+                        Me.Close()
+                        Exit Sub
                     End If
                 End If
 
@@ -115,12 +118,12 @@ Public Class frmNeumaDel
     End Sub
 
     Private Sub txtDiamLl_Pulg_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtDiamLl_Pulg.TextChanged
-        If txtDiamLl_Pulg.Text = "" Then
+        If Not IsNumeric(txtDiamLl_Pulg.Text) Then
             txtDiamLl.Text = ""
         Else
             ' Converts inches to metres at 0.0254 m per inch, rounded to 4 decimals; for example,
-            ' 24 inches gives 0.6096. Clearing the inches clears the metres, so the required check
-            ' below fails.
+            ' 24 inches gives 0.6096. Clearing the inches, or a text that is not a number, clears
+            ' the metres, so the required check in Aceptar fails.
             txtDiamLl.Text = FormatNumber(Decimal.Parse(txtDiamLl_Pulg.Text) * 0.0254, 4)
         End If
 

@@ -83,6 +83,9 @@ Public Class frmNeumaTra
             LeeMensaje("AVISOELIMINAR", m_Idioma, l_strMensaje)
             If MsgBox(l_strMensaje, vbYesNo) = vbYes Then
                 DELETE_Tabla("NeumatiTra", txtRef.Text)
+            Else
+                Me.Close()
+                Exit Sub
             End If
         End If
         m_OK = True
@@ -99,7 +102,7 @@ Public Class frmNeumaTra
 
     Private Sub txtDiamLl_Pulg_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtDiamLl_Pulg.TextChanged
 
-        If txtDiamLl_Pulg.Text = "" Then
+        If Not IsNumeric(txtDiamLl_Pulg.Text) Then
             txtDiamLl.Text = ""
         Else
             ' Converts inches to metres at 0.0254 m per inch, so 38 inches shows as 0.9652.

@@ -112,6 +112,15 @@ Partial Public Class frmPrediccion
         txtCoefi_BN2.Text = ""
         txtCoefi_MN1.Text = ""
         txtCoefi_MN2.Text = ""
+        txtReacVer1.Text = ""
+        txtReacVer2.Text = ""
+        txtRK1.Text = ""
+        txtRK2.Text = ""
+        txtRKV.Text = ""
+        txtFT.Text = ""
+        txtMUt.Text = ""
+        txtMUn.Text = ""
+        txtDelta.Text = ""
     End Sub
 
     Private Sub TipoTeoria_SelTrac()
@@ -329,14 +338,16 @@ Partial Public Class frmPrediccion
         'deslizamiento
         Dim dDesliz As Double
         If Not Modificada Then
-            ' Slip in percent. The logarithm is defined only while dMUt stays below 0.75. For
-            ' example, CN1 = 40 and MUt = 0.4 give ln(0.75/0.35) / (0.3*40) * 100 ≈ 6.35 %.
+            ' Slip in percent. The logarithm is defined only while dMUt stays below 0.75; beyond it
+            ' the result is not a finite number and the slip error is shown. For example,
+            ' CN1 = 40 and MUt = 0.4 give ln(0.75/0.35) / (0.3*40) * 100 ≈ 6.35 %.
             dDesliz = 1 / (0.3 * dCN1) * Log(0.75 / (0.75 - dMUt)) * 100
         Else
             ' The modified theory replaces the factor 0.3*CN1 with 182*CN1 / IC^1.0231. The
             ' logarithmic term is unchanged.
             dDesliz = 1 / (182 * dCN1 / dIndiceCono ^ 1.0231) * Log(0.75 / (0.75 - dMUt)) * 100
         End If
+        If Double.IsNaN(dDesliz) Or Double.IsInfinity(dDesliz) Then GoTo ErrorCalculo
         txtDelta.Text = CStr(dDesliz)
         Exit Sub
 ' sMensaje names the stage that failed.

@@ -368,8 +368,8 @@ Errores:
 
         ' Inverse of mu = G·(1 - e^(-7.5 s)) + 0.04 with G = 0.88·(1 - e^(-0.1·Bn)), times 100 for
         ' percent. Example: Bn 34.0 gives G 0.8505, and mu 0.30 gives ln(0.8505/0.5905)/7.5 ≈ 4.86
-        ' %. If mu reaches G + 0.04, Math.Log returns Infinity or NaN without raising an error, so
-        ' Errores is not reached. A mu below 0.04 gives negative slip.
+        ' %. If mu reaches G + 0.04, Math.Log returns Infinity or NaN without raising an error; the
+        ' slip shown below is checked for it. A mu below 0.04 gives negative slip.
         coef_deslizamiento_w1 = 1 / 7.5 * Math.Log((0.88 * (1 - Math.Exp(-0.1 * CEoCD_COEF_BN1)) / (0.88 * (1 - Math.Exp(-0.1 * CEoCD_COEF_BN1)) + 0.04 - coefici_MU_1))) * 100
 
 
@@ -407,6 +407,7 @@ Errores:
         coef_deslizamiento_w1 = 1 / 7.5 * Math.Log((0.88 * (1 - Math.Exp(-0.1 * CEoCD_COEF_BN1)) / (0.88 * (1 - Math.Exp(-0.1 * CEoCD_COEF_BN1)) + 0.04 - coefici_MU_1))) * 100
 
         'Calculando d
+        If Double.IsNaN(coef_deslizamiento_w1) Or Double.IsInfinity(coef_deslizamiento_w1) Then GoTo Errores
         txtDelta.Text = coef_deslizamiento_w1
 
         Exit Sub

@@ -193,9 +193,10 @@ Partial Public Class frmPrediccion
             ' one.
             CoefEje = "ERRDESLIZA"
             ' Inverts TMax = k1 + Dw(1 - e^(-Fstar·s)) to find s. A finite result needs TMax - k1
-            ' < Dw. Math.Log does not raise on a zero or negative argument, so this gives NaN or
-            ' infinity rather than the ERRDESLIZA message.
+            ' < Dw. Math.Log does not raise on a zero or negative argument, so a NaN or infinite
+            ' result is sent to the ERRDESLIZA message here.
             Delta = (1 / Fstar) * Math.Log(Dw / (Dw + Coef_k1 - TMax)) * 100
+            If Double.IsNaN(Delta) Or Double.IsInfinity(Delta) Then GoTo ERRORMEN
 
             txtDelta.Text = Delta
 

@@ -39,6 +39,7 @@ Partial Public Class frmPrediccion
         ' error.
         If Not ExisteFichero(RutaPlantilla) Then
             PresentarMensaje("NOPLANTILLA")
+            oExcel.Quit()
             Exit Sub
         End If
 

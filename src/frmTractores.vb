@@ -78,6 +78,9 @@ Public Class frmTractores
 
             If MsgBox(xapl_Resp, MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                 Call DELETE_Tabla("Tractores", txtRefer.Text)
+            Else
+                Me.Close()
+                Exit Sub
             End If
         End If
 
@@ -107,7 +110,7 @@ Public Class frmTractores
         txtPesTot.Text = ""
         txtCentMasa.Text = ""
 
-        If txtPesEjeDel.Text <> "" And txtPesEjeTra.Text <> "" Then
+        If IsNumeric(txtPesEjeDel.Text) And IsNumeric(txtPesEjeTra.Text) Then
             ' Decimal.Parse follows the current culture's decimal separator.
             txtPesTot.Text = Decimal.Parse(txtPesEjeDel.Text) + Decimal.Parse(txtPesEjeTra.Text)
         End If
@@ -119,11 +122,11 @@ Public Class frmTractores
         txtPesTot.Text = ""
         txtCentMasa.Text = ""
 
-        If txtPesEjeDel.Text <> "" And txtPesEjeTra.Text <> "" Then
+        If IsNumeric(txtPesEjeDel.Text) And IsNumeric(txtPesEjeTra.Text) Then
             txtPesTot.Text = Decimal.Parse(txtPesEjeDel.Text) + Decimal.Parse(txtPesEjeTra.Text)
         End If
 
-        If txtPesEjeDel.Text <> "" And txtPesEjeTra.Text <> "" And txtBatalla.Text <> "" Then
+        If IsNumeric(txtPesEjeDel.Text) And IsNumeric(txtPesEjeTra.Text) And IsNumeric(txtBatalla.Text) And Val(txtPesTot.Text) <> 0 Then
             ' Abscissa of the centre of mass is P2 times l over Pt, e.g. P2 1200 kp, P1 1800 kp
             ' and l 2.5 m give 1200 × 2.5 / 3000 = 1.0000 m. Pt must be filled in just above
             ' first.
@@ -133,7 +136,8 @@ Public Class frmTractores
     End Sub
 
     Private Sub txtBatalla_TextChanged(sender As Object, e As EventArgs) Handles txtBatalla.TextChanged
-        If txtPesEjeDel.Text <> "" And txtPesEjeTra.Text <> "" And txtBatalla.Text <> "" Then
+        txtCentMasa.Text = ""
+        If IsNumeric(txtPesEjeDel.Text) And IsNumeric(txtPesEjeTra.Text) And IsNumeric(txtBatalla.Text) And Val(txtPesTot.Text) <> 0 Then
             ' Reads the total already placed in txtPesTot by the weight handlers, since this
             ' handler does not recompute it.
             txtCentMasa.Text = FormatNumber((Decimal.Parse(txtPesEjeDel.Text) * Decimal.Parse(txtBatalla.Text) / Decimal.Parse(txtPesTot.Text)), 4)

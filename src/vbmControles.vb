@@ -50,7 +50,7 @@ Module vbmControles
             n = Len(Cadena)
             Dim Marca As Boolean
             Marca = False
-            Cadena_Res = 0
+            Cadena_Res = ""
 
             ' Scanning from the right means the first separator met is the rightmost one; once
             ' Marca is set, every separator further left is dropped.
@@ -75,7 +75,7 @@ Module vbmControles
             n = Len(Cadena)
             Dim Marca As Boolean
             Marca = False
-            Cadena_Res = 0
+            Cadena_Res = ""
 
             ' Same scan as the branch above with the roles swapped: ',' is the decimal separator
             ' and '.' is dropped as grouping.
@@ -113,7 +113,7 @@ Module vbmControles
         n = Len(Cadena)
         Dim Marca As Boolean
         Marca = False
-        Cadena_Res = 0
+        Cadena_Res = ""
 
         For i = n To 1 Step -1
             Caracter = Mid(Cadena, i, 1)
@@ -451,7 +451,7 @@ Err_Habilitar:
             Dim valor As String
             Fila_activa = grd.Rows(fila)
             For col = 0 To NumCols - 1
-                valor = (Fila_activa.Cells(col).Value)
+                valor = Convert.ToString(Fila_activa.Cells(col).Value)
                 xlApp.Cells(fila + 2, col + 1).Value = valor
                 ' Only columns whose default style is MiddleRight are right-aligned in the sheet;
                 ' other alignments keep Excel's default.
@@ -697,7 +697,9 @@ Err_ImpExcel:
                             ' fails, so the records must be numbered without gaps; a missing index
                             ' stops the rest.
                             While RegIdioma(cadenaform, cadenactr, k, tipctr, Idioma, Descrip)
-                                .Controls(i).Controls(j).Controls(k).Text = Descrip
+                                With CType(.Controls(i).Controls(j), ListBox).Items
+                                    If k < .Count Then .Item(k) = Descrip Else .Add(Descrip)
+                                End With
                                 k = k + 1
                             End While
                         End If
@@ -759,7 +761,9 @@ Err_ImpExcel:
                         ' missing index ends the loop.
                         j = 0
                         While RegIdioma(cadenaform, cadenactr, j, tipctr, Idioma, Descrip)
-                            .Controls(i).Controls(j).Text = Descrip
+                            With CType(.Controls(i), ListBox).Items
+                                If j < .Count Then .Item(j) = Descrip Else .Add(Descrip)
+                            End With
                             j = j + 1
                         End While
                     End If
@@ -1123,7 +1127,9 @@ Err_ImpExcel:
                             tipctr = "lis"
                             k = 0
                             While RegIdioma(cadenaform, cadenactr, k, tipctr, Idioma, Descrip)
-                                .Controls(i).Controls(j).Controls(k).Text = Descrip
+                                With CType(.Controls(i).Controls(j), ListBox).Items
+                                    If k < .Count Then .Item(k) = Descrip Else .Add(Descrip)
+                                End With
                                 k = k + 1
                             End While
                         End If
@@ -1182,7 +1188,9 @@ Err_ImpExcel:
                         tipctr = "lis"
                         j = 0
                         While RegIdioma(cadenaform, cadenactr, j, tipctr, Idioma, Descrip)
-                            .Controls(i).Controls(j).Text = Descrip
+                            With CType(.Controls(i), ListBox).Items
+                                If j < .Count Then .Item(j) = Descrip Else .Add(Descrip)
+                            End With
                             j = j + 1
                         End While
                     End If
@@ -1308,6 +1316,7 @@ Err_ImpExcel:
 
         If Not ExisteFichero(NomPlantilla) Then
             Call PresentarMensaje("NOPLANTILLA")
+            Aplicacion.Quit()
             Exit Sub
         End If
 

@@ -1,11 +1,15 @@
 ' Stand-in for Word's automation library (Microsoft.Office.Interop.Word), a host program that
-' cannot be had here. It tells on standard output which document a user would see opened.
+' cannot be had here. It tells on standard output which document a user would see opened, and a quit.
 Namespace Global.Microsoft.Office.Interop.Word
 
     Friend Class Application
 
         Public Property Visible As Boolean
         Public ReadOnly Property Documents As New Documents()
+
+        Public Sub Quit()
+            Console.WriteLine("Word: quit")
+        End Sub
 
     End Class
 

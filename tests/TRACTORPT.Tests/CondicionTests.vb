@@ -67,15 +67,16 @@ Public Class CondicionTests
     <Fact>
     Public Sub ExportaLaListaAExcel()
         Dim lista = AbrirLista()
+        Sql("INSERT INTO Condiciones (cod_referencia) VALUES (?)", "C2")
         Con(Sub() lista.cmdAñadir.PerformClick(), Rellenar("C1"))
-        lista.cmdExcel.PerformClick()
+        Con(Sub() lista.cmdExcel.PerformClick())
         Dim libro = Salida.ToString()
         Assert.Contains("Excel: workbook added from template ", libro)
         Assert.Contains("Exportar.xlt", libro)
-        For Each celda In {"(1, 1) = cod_referencia", "(1, 2) = qnu_IndCono", "(1, 4) = txt_descripcion", "(2, 1) = C1", "(2, 2) = 800", "(2, 3) = 1500"}
+        For Each celda In {"(1, 1) = cod_referencia", "(1, 2) = qnu_IndCono", "(1, 4) = txt_descripcion", "(2, 1) = C1", "(2, 2) = 800", "(2, 3) = 1500", "(3, 1) = C2", "(3, 4) = "}
             Assert.Contains("Excel: cell " & celda & Environment.NewLine, libro)
         Next
-        Assert.DoesNotContain("(3, 1)", libro)
+        Assert.DoesNotContain("(4, 1)", libro)
     End Sub
 
 End Class

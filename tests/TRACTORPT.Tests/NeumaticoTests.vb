@@ -8,6 +8,7 @@ Public MustInherit Class NeumaticoTests
     ' The menu item that opens the list, and the prediction column that holds the tyre.
     Protected MustOverride Function Menu(ventana As MDITraccion) As ToolStripMenuItem
     Protected MustOverride ReadOnly Property CampoPrediccion As String
+    Protected MustOverride Function Ficha() As Form
 
     Private Function AbrirLista() As Form
         Dim ventana = Principal()
@@ -88,6 +89,15 @@ Public MustInherit Class NeumaticoTests
     End Sub
 
     <Fact>
+    Public Sub LasPulgadasQueNoSonUnNumeroVacianLosMetros()
+        Dim neumatico = Ficha()
+        Campo(neumatico, "txtDiamLl_Pulg").Text = "24"
+        Assert.Equal(FormatNumber(0.6096, 4), Campo(neumatico, "txtDiamLl").Text)
+        Campo(neumatico, "txtDiamLl_Pulg").Text = "-"
+        Assert.Equal("", Campo(neumatico, "txtDiamLl").Text)
+    End Sub
+
+    <Fact>
     Public Sub NoEliminaUnNeumaticoQueUsaUnaPrediccion()
         Dim lista As Form = AbrirLista()
         Con(Sub() Boton(lista, "cmdAñadir"), Rellenar("N1"))
@@ -128,6 +138,10 @@ Public Class NeumaticoTraseroTests
 
     Protected Overrides ReadOnly Property CampoPrediccion As String = "cod_RefNeuTra"
 
+    Protected Overrides Function Ficha() As Form
+        Return New frmNeumaTra()
+    End Function
+
 End Class
 
 Public Class NeumaticoDelanteroTests
@@ -138,5 +152,9 @@ Public Class NeumaticoDelanteroTests
     End Function
 
     Protected Overrides ReadOnly Property CampoPrediccion As String = "cod_RefNeuDel"
+
+    Protected Overrides Function Ficha() As Form
+        Return New frmNeumaDel()
+    End Function
 
 End Class

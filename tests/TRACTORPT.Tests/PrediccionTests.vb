@@ -94,6 +94,25 @@ Public Class PrediccionTests
         Assert.Equal({Texto("ERRCALCULO")}, Mensajes)
     End Sub
 
+    <Theory>
+    <InlineData("CNORI")>
+    <InlineData("MN")>
+    <InlineData("BN")>
+    Public Sub UnDeslizamientoImposibleLoAvisa(teoria As String)
+        Sql("INSERT INTO Condiciones (cod_referencia, qnu_IndCono, qnu_TracHor) VALUES (?,?,?)", "C9", 800, 5000)
+        Dim deslizamiento As String = Nothing
+        Crear(Sub(ficha)
+                  Elegir(ficha, teoria, "SIMPLE")
+                  ficha.cmbRefCondi.SelectedItem = "C9"
+                  ficha.txtReferencia.Text = "P1"
+                  ficha.cmdEXEPrediccion.PerformClick()
+                  deslizamiento = ficha.txtDelta.Text
+                  ficha.DialogResult = DialogResult.Cancel
+              End Sub, Pulsar(DialogResult.OK))
+        Assert.Equal({Texto("ERRDESLIZA")}, Mensajes)
+        Assert.Equal("", deslizamiento)
+    End Sub
+
     <Fact>
     Public Sub EnInglesElInformeLlevaLosLiteralesYLaVistaPreviaNoImprime()
         SaveSetting("TRACTOR_PT", "Configuracion", "Idioma", "INGLES")

@@ -49,7 +49,10 @@ Public Class PrincipalTests
 
     <Fact>
     Public Sub LaConfiguracionRechazaUnFicheroQueNoExisteYCancelarPregunta()
+        Dim otra = IO.Path.Combine(Carpeta, "otra.mdb")
+        IO.File.Copy(BaseDatos, otra)
         Dim ventana = Principal()
+        Dim buscada As String = ""
         Con(Sub() ventana.toolAccederCFG.PerformClick(),
             Sub(f)
                 Dim configuracion = DirectCast(f, frmConfiguracion)
@@ -57,10 +60,19 @@ Public Class PrincipalTests
                 configuracion.txtPathBBDD.Text = IO.Path.Combine(Carpeta, "no existe.mdb")
                 configuracion.cmdAceptar.PerformClick()
                 Assert.True(configuracion.Visible)
+                configuracion.cmdBuscar.PerformClick()
+                buscada = configuracion.txtPathBBDD.Text
                 configuracion.cmdCancel.PerformClick()
-            End Sub, Pulsar(DialogResult.OK), Pulsar(DialogResult.OK))
+            End Sub, Pulsar(DialogResult.OK),
+            Sub(dialogo)
+                ' Mono's file dialog: the empty combo takes the file name, then Open.
+                dialogo.Controls.OfType(Of ComboBox).Single(Function(c) c.Text = "").Text = otra
+                dialogo.Controls.OfType(Of Button).Single(Function(b) b.Text = "Open").PerformClick()
+            End Sub, Pulsar(DialogResult.OK))
+        Assert.Equal(otra, buscada)
         Assert.Equal({Texto("BBDDERRONEA"), Texto("CONFIRSALIR")}, Mensajes)
         Assert.Equal("CASTELLANO", m_Idioma)
+        Assert.Equal(BaseDatos, m_NameBBDD)
         Assert.Equal(BaseDatos, GetSetting("TRACTOR_PT", "Configuracion", "BBDD"))
         Assert.Equal("&Archivo", ventana.mnuArchivo.Text)
     End Sub

@@ -80,6 +80,11 @@ Public Class TractorTests
         Assert.Equal(FormatNumber(1.2, 4), ficha.txtCentMasa.Text)
         ficha.txtPesEjeTra.Text = "4000"
         Assert.Equal(FormatNumber(1, 4), ficha.txtCentMasa.Text)
+        ficha.txtPesEjeTra.Text = "4000x"
+        Assert.Equal({"", ""}, {ficha.txtPesTot.Text, ficha.txtCentMasa.Text})
+        ficha.txtPesEjeTra.Text = "0"
+        ficha.txtPesEjeDel.Text = "0"
+        Assert.Equal({"0", ""}, {ficha.txtPesTot.Text, ficha.txtCentMasa.Text})
     End Sub
 
     <Fact>
