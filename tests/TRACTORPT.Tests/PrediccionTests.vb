@@ -3,7 +3,7 @@
 ''' ratio 1.2), the rear tyre (0.5 m wide, 1.8 m unloaded, rolling radius 0.8 m, loaded radius
 ''' 0.7 m, rim 38", 3000 kg), the front tyre (0.3, 1.2, 0.55, 0.5, rim 24", 2000 kg) and the
 ''' condition (cone index 800, pull 1500 kg) give the expected results, worked out by hand from
-''' the formulas of frmPrediccion.3 to .5.
+''' the formulas of frmPrediccion (Calculo, CNDoble_BN and MN).
 ''' </summary>
 Public MustInherit Class PrediccionBase
     Inherits Entorno
