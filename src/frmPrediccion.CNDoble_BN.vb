@@ -15,10 +15,10 @@ Partial Public Class frmPrediccion
         Dim CES1_RUEDExBAL As Double, CES2_RUEDExBAL As Double, CONEs As Double, DEFO1_MOD As Double, DEFO2_MOD As Double, ALT_SECO_TORO_1 As Double, ALT_SECO_TORO_2 As Double
         Dim COEFICI1 As Double, COEFICI2 As Double, COEFROD_K1 As Double, COEFROD_K2 As Double, RODk1 As Double, RODk2 As Double, RODkV As Double, AD As Double
         Dim Fuerza_Trac_TOTAL_Ft As Double, PAR_TRAC_DESL_Mt As Double, Delta_D1_DEG As Double, Delta_D2_DEG As Double, AuxR2_VERT As Double, AuxFT_Kg As Double, COEF_DESLIZA As Double
-        Dim ALTURA_ENG As Double, ANCHO_BALON As Double, DIAML As Double, FR_TRAC As Double, displce As String, displace As String, numcar As Double
-        Dim OtroCrN1 As Double, OtroDfreq1 As Double, OtroKspring1 As Double, OtroCrN2 As Double, OtroDfreq2 As Double, OtroKspring2 As Double, OtroDIAM As Double
+        Dim ALTURA_ENG As Double, ANCHO_BALON As Double, DIAML As Double, FR_TRAC As Double, sMensaje As String, OtroModelo As String, OtroDiamSinCar As Double
+        Dim OtroRadioEst1 As Double, OtroDiamLlanta1 As Double, OtroPesoMax1 As Double, OtroRadioEst2 As Double, OtroDiamLlanta2 As Double, OtroPesoMax2 As Double, OtroPulgadas As Double
 
-        displce = "ERRCALCULO"
+        sMensaje = "ERRCALCULO"
         ' Text is converted to Double by VB's culture-aware conversion, so empty or non-numeric
         ' text jumps to Errores with ERRCALCULO.
         PT_TRA = txtPesEjeTra.Text
@@ -36,13 +36,13 @@ Partial Public Class frmPrediccion
         RADR1 = txtRadRod1.Text
         RelMec = txtRelMeca.Text
 
-        Call Select_NeumaticoOtrosCampos("Tra", cmbRefNeuTra.Text, OtroCrN1, OtroDfreq1, OtroKspring1, OtroDIAM, displace, numcar)
+        Call Select_NeumaticoOtrosCampos("Tra", cmbRefNeuTra.Text, OtroRadioEst1, OtroDiamLlanta1, OtroPesoMax1, OtroPulgadas, OtroModelo, OtroDiamSinCar)
 
         BAL2 = txtBalon2.Text
         DIAML2 = txtDiamLl2.Text
         RADR2 = txtRadRod2.Text
 
-        Call Select_NeumaticoOtrosCampos("Del", cmbRefNeuDel.Text, OtroCrN2, OtroDfreq2, OtroKspring2, OtroDIAM, displace, numcar)
+        Call Select_NeumaticoOtrosCampos("Del", cmbRefNeuDel.Text, OtroRadioEst2, OtroDiamLlanta2, OtroPesoMax2, OtroPulgadas, OtroModelo, OtroDiamSinCar)
 
         ' AD = 1 means both axles run at the same slip.
         AD = RelMec * (RADR2 / RADR1)
@@ -115,7 +115,7 @@ Partial Public Class frmPrediccion
 
         ' From here a runtime error reports ERRDESLIZA. Errors inside the solvers are caught there
         ' and reported as ERRCALCULO.
-        displce = "ERRDESLIZA"
+        sMensaje = "ERRDESLIZA"
         ' Both solvers start from slip 0. A 0 result also comes back after NORAIZ or a solver
         ' error, so a shown 0 is not proof of zero slip.
         If Not Modificada Then 'llego con T/m
@@ -137,7 +137,7 @@ Partial Public Class frmPrediccion
 
         Exit Sub
 Errores:
-        Call PresentarMensaje(displce)
+        Call PresentarMensaje(sMensaje)
 
     End Sub
 
@@ -151,8 +151,8 @@ Errores:
         'para el calculo del desplazamiento del tractor no modificada por el cono
         On Error GoTo Errores
         Dim x As Double, y As Double, yd As Double, E As Double
-        Dim ii As Integer, displce As String
-        displce = "ERRCALCULO"
+        Dim ii As Integer, sMensaje As String
+        sMensaje = "ERRCALCULO"
 
         E = 1.0E-05
         For ii = 0 To 500
@@ -173,7 +173,7 @@ Donde:
         Raiz_CN = delta
         Exit Function
 Errores:
-        Call PresentarMensaje(displce)
+        Call PresentarMensaje(sMensaje)
 
     End Function
 
@@ -185,8 +185,8 @@ Errores:
         'para el calculo del desplazamiento del tractor modificada por el cono
         On Error GoTo Errores
         Dim x As Double, y As Double, yd As Double, E As Double
-        Dim ii As Integer, displce As String
-        displce = "ERRCALCULO"
+        Dim ii As Integer, sMensaje As String
+        sMensaje = "ERRCALCULO"
 
         E = 0.00001
         For ii = 0 To 500
@@ -207,7 +207,7 @@ Donde:
         Raiz_CN_MODIF = delta
         Exit Function
 Errores:
-        Call PresentarMensaje(displce)
+        Call PresentarMensaje(sMensaje)
 
     End Function
 
@@ -222,16 +222,16 @@ Errores:
         On Error GoTo Errores
         Dim PT_DEL As Double, PT_TRA As Double, DIAML1 As Double
         Dim PTOTAL As Double, RelMec As Double, CONO As Double, FuerTrac As Double, BAL1 As Double, BAL2 As Double, DIAML2 As Double, RADR1 As Double, RADR2 As Double, PAR_ROD As Double
-        Dim ALTURA_ENG As Double, ANCHO_BALON As Double, DIAML As Double, FR_TRAC As Double, displce As String, BATAL As Double
+        Dim ALTURA_ENG As Double, ANCHO_BALON As Double, DIAML As Double, FR_TRAC As Double, sMensaje As String, BATAL As Double
         Dim DEFl_NEUM1 As Double, DEFl_NEUM2 As Double, AltorCentroEje As Double, Reac1_VEREJE As Double, AltuBa1 As Double, AltuBa2 As Double
         Dim CEoCD_R1_VERT As Double, CEoCD_R2_VERT As Double, PT_TRA_DEL As Double, CES1_RUEDExBAL As Double, CES2_RUEDExBAL As Double, CEoCD_Deflex_MOD1 As Double, CEoCD_Deflex_MOD2 As Double
         Dim CEoCD_COEF_BN1 As Double, CEoCD_COEF_BN2 As Double, CEoCD_KK1 As Double, CEoCD_KK2 As Double, CEoCD_RK1 As Double, CEoCD_RK2 As Double, CEoCD_RKV As Double, AD As Double
         Dim CEoCD_Fuerza_Trac_TOTAL_Ft As Double
-        Dim OtroCrN1 As Double, OtroDfreq1 As Double, OtroKspring1 As Double, OtroCrN2 As Double, OtroDfreq2 As Double, OtroKspring2 As Double, OtroDIAM As Double
-        Dim displace As String, numcar As Double
+        Dim OtroRadioEst1 As Double, OtroDiamLlanta1 As Double, OtroPesoMax1 As Double, OtroRadioEst2 As Double, OtroDiamLlanta2 As Double, OtroPesoMax2 As Double, OtroPulgadas As Double
+        Dim OtroModelo As String, OtroDiamSinCar As Double
         Dim COEFROD_K1 As Double, COEFROD_K2 As Double
 
-        displce = "ERRCALCULO"
+        sMensaje = "ERRCALCULO"
         PT_DEL = txtPesEjeDel.Text
         PT_TRA = txtPesEjeTra.Text
         PTOTAL = txtPesTot.Text
@@ -247,30 +247,30 @@ Errores:
         RADR1 = txtRadRod1.Text
         RelMec = txtRelMeca.Text
 
-        Call Select_NeumaticoOtrosCampos("Tra", cmbRefNeuTra.Text, OtroCrN1, OtroDfreq1, OtroKspring1, OtroDIAM, displace, numcar)
+        Call Select_NeumaticoOtrosCampos("Tra", cmbRefNeuTra.Text, OtroRadioEst1, OtroDiamLlanta1, OtroPesoMax1, OtroPulgadas, OtroModelo, OtroDiamSinCar)
 
         BAL2 = txtBalon2.Text
         DIAML2 = txtDiamLl2.Text
         RADR2 = txtRadRod2.Text
 
-        Call Select_NeumaticoOtrosCampos("Del", cmbRefNeuDel.Text, OtroCrN2, OtroDfreq2, OtroKspring2, OtroDIAM, displace, numcar)
+        Call Select_NeumaticoOtrosCampos("Del", cmbRefNeuDel.Text, OtroRadioEst2, OtroDiamLlanta2, OtroPesoMax2, OtroPulgadas, OtroModelo, OtroDiamSinCar)
 
         PAR_ROD = RelMec * (RADR2 / RADR1)
 
-        DEFl_NEUM1 = (DIAML1) / 2 - OtroCrN1
-        DEFl_NEUM2 = (DIAML2) / 2 - OtroCrN2
+        DEFl_NEUM1 = (DIAML1) / 2 - OtroRadioEst1
+        DEFl_NEUM2 = (DIAML2) / 2 - OtroRadioEst2
         If OnLine Then txtDeflexion_D1.Text = DEFl_NEUM1
         If OnLine Then txtDeflexion_D2.Text = DEFl_NEUM2
         CE_DEL1 = DEFl_NEUM1
         CE_DEL2 = DEFl_NEUM2
 
-        CEoCD_Deflex_MOD1 = DEFl_NEUM1 * (PT_TRA / 2 / OtroKspring1)
-        CEoCD_Deflex_MOD2 = DEFl_NEUM2 * (PT_DEL / 2 / OtroKspring2)
+        CEoCD_Deflex_MOD1 = DEFl_NEUM1 * (PT_TRA / 2 / OtroPesoMax1)
+        CEoCD_Deflex_MOD2 = DEFl_NEUM2 * (PT_DEL / 2 / OtroPesoMax2)
         CE_DELM1 = CEoCD_Deflex_MOD1
         CE_DELM2 = CEoCD_Deflex_MOD2
 
-        AltuBa1 = (DIAML1 - OtroDfreq1) / 2
-        AltuBa2 = (DIAML2 - OtroDfreq2) / 2
+        AltuBa1 = (DIAML1 - OtroDiamLlanta1) / 2
+        AltuBa2 = (DIAML2 - OtroDiamLlanta2) / 2
         If OnLine Then txtAltSecTo_h1.Text = AltuBa1
         If OnLine Then txtAltSecTo_h2.Text = AltuBa2
 
@@ -315,8 +315,8 @@ Errores:
         If OnLine Then txtReacVer2.Text = Reac2_VERT_Tot
         CD_R1Y = Reac1_VERT_Tot
         CD_R2Y = Reac2_VERT_Tot
-        CEoCD_Deflex_MOD1 = DEFl_NEUM1 * (Reac1_VERT_Tot / 2 / OtroKspring1)
-        CEoCD_Deflex_MOD2 = DEFl_NEUM2 * (Reac2_VERT_Tot / 2 / OtroKspring2)
+        CEoCD_Deflex_MOD1 = DEFl_NEUM1 * (Reac1_VERT_Tot / 2 / OtroPesoMax1)
+        CEoCD_Deflex_MOD2 = DEFl_NEUM2 * (Reac2_VERT_Tot / 2 / OtroPesoMax2)
         If OnLine Then txtDefleMod_Dm1.Text = CEoCD_Deflex_MOD1
         If OnLine Then txtDefleMod_Dm2.Text = CEoCD_Deflex_MOD2
         CD_DELM1 = CEoCD_Deflex_MOD1
@@ -403,7 +403,7 @@ Errores:
         txtMUt.Text = coefici_MU_1
         txtMUn.Text = AUTREF
 
-        displce = "ERRDESLIZA"
+        sMensaje = "ERRDESLIZA"
         coef_deslizamiento_w1 = 1 / 7.5 * Math.Log((0.88 * (1 - Math.Exp(-0.1 * CEoCD_COEF_BN1)) / (0.88 * (1 - Math.Exp(-0.1 * CEoCD_COEF_BN1)) + 0.04 - coefici_MU_1))) * 100
 
         'Calculando d
@@ -413,7 +413,7 @@ Errores:
         Exit Sub
 
 Errores:
-        Call PresentarMensaje(displce)
+        Call PresentarMensaje(sMensaje)
 
 
     End Sub
@@ -429,16 +429,16 @@ Errores:
         On Error GoTo Errores
         Dim PT_DEL As Double, PT_TRA As Double, DIAML2 As Double, DIAML1 As Double
         Dim PTOTAL As Double, RelMec As Double, CONO As Double, FuerTrac As Double, BAL1 As Double, BAL2 As Double, RADR1 As Double, RADR2 As Double, PAR_ROD As Double
-        Dim ALTURA_ENG As Double, ANCHO_BALON As Double, DIAML As Double, FR_TRAC As Double, displce As String, BATAL As Double
+        Dim ALTURA_ENG As Double, ANCHO_BALON As Double, DIAML As Double, FR_TRAC As Double, sMensaje As String, BATAL As Double
         Dim DEFl_NEUM1 As Double, DEFl_NEUM2 As Double, AltorCentroEje As Double, Reac1_VEREJE As Double, AltuBa1 As Double, AltuBa2 As Double
         Dim CEoCD_R1_VERT As Double, CEoCD_R2_VERT As Double, PT_TRA_DEL As Double, CES1_RUEDExBAL As Double, CES2_RUEDExBAL As Double, CEoCD_Deflex_MOD1 As Double, CEoCD_Deflex_MOD2 As Double
         Dim CEoCD_COEF_BN1 As Double, CEoCD_COEF_BN2 As Double, CEoCD_KK1 As Double, CEoCD_KK2 As Double, CEoCD_RK1 As Double, CEoCD_RK2 As Double, CEoCD_RKV As Double, AD As Double
         Dim CEoCD_Fuerza_Trac_TOTAL_Ft As Double
-        Dim OtroCrN1 As Double, OtroDfreq1 As Double, OtroKspring1 As Double, OtroCrN2 As Double, OtroDfreq2 As Double, OtroKspring2 As Double, OtroDIAM As Double
-        Dim displace As String, numcar As Double
+        Dim OtroRadioEst1 As Double, OtroDiamLlanta1 As Double, OtroPesoMax1 As Double, OtroRadioEst2 As Double, OtroDiamLlanta2 As Double, OtroPesoMax2 As Double, OtroPulgadas As Double
+        Dim OtroModelo As String, OtroDiamSinCar As Double
         Dim COEFROD_K1 As Double, COEFROD_K2 As Double
 
-        displce = "ERRCALCULO"
+        sMensaje = "ERRCALCULO"
         PT_DEL = txtPesEjeDel.Text
         PT_TRA = txtPesEjeTra.Text
         PTOTAL = txtPesTot.Text
@@ -454,31 +454,31 @@ Errores:
         RADR1 = txtRadRod1.Text
         RelMec = txtRelMeca.Text
 
-        Call Select_NeumaticoOtrosCampos("Tra", cmbRefNeuTra.Text, OtroCrN1, OtroDfreq1, OtroKspring1, OtroDIAM, displace, numcar)
+        Call Select_NeumaticoOtrosCampos("Tra", cmbRefNeuTra.Text, OtroRadioEst1, OtroDiamLlanta1, OtroPesoMax1, OtroPulgadas, OtroModelo, OtroDiamSinCar)
 
         BAL2 = txtBalon2.Text
         DIAML2 = txtDiamLl2.Text
         RADR2 = txtRadRod2.Text
 
-        Call Select_NeumaticoOtrosCampos("Del", cmbRefNeuDel.Text, OtroCrN2, OtroDfreq2, OtroKspring2, OtroDIAM, displace, numcar)
+        Call Select_NeumaticoOtrosCampos("Del", cmbRefNeuDel.Text, OtroRadioEst2, OtroDiamLlanta2, OtroPesoMax2, OtroPulgadas, OtroModelo, OtroDiamSinCar)
 
         AD = RelMec * (RADR2 / RADR1)
 
-        DEFl_NEUM1 = (DIAML1) / 2 - OtroCrN1
-        DEFl_NEUM2 = (DIAML2) / 2 - OtroCrN2
+        DEFl_NEUM1 = (DIAML1) / 2 - OtroRadioEst1
+        DEFl_NEUM2 = (DIAML2) / 2 - OtroRadioEst2
         If OnLine Then txtDeflexion_D1.Text = DEFl_NEUM1
         If OnLine Then txtDeflexion_D2.Text = DEFl_NEUM2
         CE_DEL1 = DEFl_NEUM1
         CE_DEL2 = DEFl_NEUM2
 
-        CEoCD_Deflex_MOD1 = DEFl_NEUM1 * (PT_TRA / 2 / OtroKspring1)
-        CEoCD_Deflex_MOD2 = DEFl_NEUM2 * (PT_DEL / 2 / OtroKspring2)
+        CEoCD_Deflex_MOD1 = DEFl_NEUM1 * (PT_TRA / 2 / OtroPesoMax1)
+        CEoCD_Deflex_MOD2 = DEFl_NEUM2 * (PT_DEL / 2 / OtroPesoMax2)
         CE_DELM1 = CEoCD_Deflex_MOD1
         CE_DELM2 = CEoCD_Deflex_MOD2
 
 
-        AltuBa1 = (DIAML1 - OtroDfreq1) / 2
-        AltuBa2 = (DIAML2 - OtroDfreq2) / 2
+        AltuBa1 = (DIAML1 - OtroDiamLlanta1) / 2
+        AltuBa2 = (DIAML2 - OtroDiamLlanta2) / 2
         If OnLine Then txtAltSecTo_h1.Text = AltuBa1
         If OnLine Then txtAltSecTo_h2.Text = AltuBa2
 
@@ -522,8 +522,8 @@ Errores:
         If OnLine Then txtReacVer2.Text = Reac2_VERT_Tot
         CD_R1Y = Reac1_VERT_Tot
         CD_R2Y = Reac2_VERT_Tot
-        CEoCD_Deflex_MOD1 = DEFl_NEUM1 * (Reac1_VERT_Tot / 2 / OtroKspring1)
-        CEoCD_Deflex_MOD2 = DEFl_NEUM2 * (Reac2_VERT_Tot / 2 / OtroKspring2)
+        CEoCD_Deflex_MOD1 = DEFl_NEUM1 * (Reac1_VERT_Tot / 2 / OtroPesoMax1)
+        CEoCD_Deflex_MOD2 = DEFl_NEUM2 * (Reac2_VERT_Tot / 2 / OtroPesoMax2)
         If OnLine Then txtDefleMod_Dm1.Text = CEoCD_Deflex_MOD1
         If OnLine Then txtDefleMod_Dm2.Text = CEoCD_Deflex_MOD2
         CD_DELM1 = CEoCD_Deflex_MOD1
@@ -615,7 +615,7 @@ Errores:
         CONSTANTE_GENERAL = (-CONSTANTE1 * CD_R1Y) - CONSTANTE2 * CD_R2Y + (-0.04 * PTOTAL + PAR_TRAC_DESL_Mt) / 0.88
         C4 = Math.Exp(-7.5 * ((AD - 1) / AD))
 
-        displce = "ERRDESLIZA"
+        sMensaje = "ERRDESLIZA"
         COEF_DESLIZA = 0
         COEF_DESLIZA = Raiz_BN(COEF_DESLIZA, CD_R1Y, CD_R2Y, CONSTANTE1, CONSTANTE2, CONSTANTE_GENERAL, C4, AD)
 
@@ -628,7 +628,7 @@ Errores:
 
         Exit Sub
 Errores:
-        Call PresentarMensaje(displce)
+        Call PresentarMensaje(sMensaje)
 
 
     End Sub
@@ -637,9 +637,9 @@ Errores:
 
         On Error GoTo Errores
         Dim x As Double, y As Double, yd As Double, E As Double
-        Dim ii As Integer, displce As String
+        Dim ii As Integer, sMensaje As String
 
-        displce = "ERRCALCULO"
+        sMensaje = "ERRCALCULO"
 
         E = 0.00001
         For ii = 0 To 500
@@ -662,7 +662,7 @@ Donde:
         Raiz_BN = delta
         Exit Function
 Errores:
-        Call PresentarMensaje(displce)
+        Call PresentarMensaje(sMensaje)
 
     End Function
 

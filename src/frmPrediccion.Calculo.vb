@@ -242,7 +242,7 @@ Partial Public Class frmPrediccion
 
     'Teoría del número de cono (original o modificada) con tracción simple
     Private Sub Calcular_CNORI_SIMPLE(Modificada As Boolean, OnLine As Boolean)
-        Dim dCampo1Tra, dCampo1Del, dCampo2Tra, dCampo2Del, dCampo3Tra, dCampo3Del, dCampo4, dCampo5 As Double
+        Dim dRadioEstTra, dRadioEstDel, dDiamLlantaTra, dDiamLlantaDel, dPesoMaxTra, dPesoMaxDel, dPulgadas, dDiamSinCar As Double
         ' A non-numeric or empty input field makes CDbl raise an error. The routine then jumps to
         ' the message at the end.
         On Error GoTo ErrorCalculo
@@ -262,12 +262,12 @@ Partial Public Class frmPrediccion
         dDiamLl1 = CDbl(txtDiamLl1.Text)
         dRadRod1 = CDbl(txtRadRod1.Text)
         Dim dRelMeca As Double = CDbl(txtRelMeca.Text)
-        Dim sCampoTexto As String = ""
-        Call Select_NeumaticoOtrosCampos("Tra", cmbRefNeuTra.Text, dCampo1Tra, dCampo2Tra, dCampo3Tra, dCampo4, sCampoTexto, dCampo5)
+        Dim sModelo As String = ""
+        Call Select_NeumaticoOtrosCampos("Tra", cmbRefNeuTra.Text, dRadioEstTra, dDiamLlantaTra, dPesoMaxTra, dPulgadas, sModelo, dDiamSinCar)
         dBalon2 = CDbl(txtBalon2.Text)
         dDiamLl2 = CDbl(txtDiamLl2.Text)
         dRadRod2 = CDbl(txtRadRod2.Text)
-        Call Select_NeumaticoOtrosCampos("Del", cmbRefNeuDel.Text, dCampo1Del, dCampo2Del, dCampo3Del, dCampo4, sCampoTexto, dCampo5)
+        Call Select_NeumaticoOtrosCampos("Del", cmbRefNeuDel.Text, dRadioEstDel, dDiamLlantaDel, dPesoMaxDel, dPulgadas, sModelo, dDiamSinCar)
         Dim dRelAvance As Double = dRelMeca * (dRadRod2 / dRadRod1)
         'número de cono con el reparto estático
         Dim dCN1 As Double = dIndiceCono * dBalon1 * dDiamLl1 * (2000 / (dPesEjeTra * 9.81))

@@ -11,11 +11,11 @@ Partial Public Class frmPrediccion
         If xti_TipOpera = "CONSULTA" Or xti_TipOpera = "COPIAR" Or xti_TipOpera = "MODIFICACION" Or xti_TipOpera = "BAJA" Then
             ' The stored record is read before the version snapshot below, so that old_Version
             ' holds the saved version rather than an empty box.
-            Select_Prediccion((Me))
+            Select_Prediccion(Me)
         End If
 
         ' Evitamos que quede en blanco el número de version
-        old_Version = (txtVersPred.Text)
+        old_Version = txtVersPred.Text
 
         ' The six lookup combos are filled here, after the record has been read.
         CargarCombo("RefTractores", m_Idioma, cmbRefTractor)
@@ -50,7 +50,7 @@ Partial Public Class frmPrediccion
 
     End Sub
 
-    Private Sub TextBox2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtRadRod2.TextChanged
+    Private Sub txtRadRod2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtRadRod2.TextChanged
 
     End Sub
 
@@ -75,7 +75,7 @@ Partial Public Class frmPrediccion
         If Validar_Requerido_Combo(cmbTraccPred) = False Then Exit Sub
 
         ' Validamos la clave duplicada
-        If (xti_TipOpera = "ALTA" Or xti_TipOpera = "COPIAR") AndAlso ClaveDuplicada("Predicciones", (txtReferencia.Text)) Then
+        If (xti_TipOpera = "ALTA" Or xti_TipOpera = "COPIAR") AndAlso ClaveDuplicada("Predicciones", txtReferencia.Text) Then
             ' Only new records (ALTA, COPIAR) are checked for a duplicate reference. A
             ' MODIFICACION keeps the key it was loaded with.
             PresentarMensaje("REFDUPLI")
@@ -114,7 +114,7 @@ Partial Public Class frmPrediccion
             LeeMensaje("AVISOELIMINAR", m_Idioma, ls_Mens)
 
             ' ¿Está seguro?
-            If vbYes = MsgBox(ls_Mens, vbYesNo) Then DELETE_Tabla("Predicciones", (txtReferencia.Text))
+            If vbYes = MsgBox(ls_Mens, vbYesNo) Then DELETE_Tabla("Predicciones", txtReferencia.Text)
         End If
 
         ' Salimos de la pantalla .......
@@ -122,23 +122,23 @@ Partial Public Class frmPrediccion
     End Sub
 
     Private Sub cmbRefTractor_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbRefTractor.SelectedIndexChanged
-        Select_TractorPrediccion((Me))
+        Select_TractorPrediccion(Me)
     End Sub
 
     Private Sub cmbRefNeuTra_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbRefNeuTra.SelectedIndexChanged
         ' "Tra" selects the rear tyre lookup, and the combo text is passed as the tyre reference.
-        Select_NeumaticoPrediccion((Me), "Tra", cmbRefNeuTra.Text)
+        Select_NeumaticoPrediccion(Me, "Tra", cmbRefNeuTra.Text)
 
     End Sub
 
     Private Sub cmbRefNeuDel_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbRefNeuDel.SelectedIndexChanged
         ' "Del" selects the front tyre lookup, with the front combo text as the reference.
-        Select_NeumaticoPrediccion((Me), "Del", cmbRefNeuDel.Text)
+        Select_NeumaticoPrediccion(Me, "Del", cmbRefNeuDel.Text)
 
     End Sub
 
     Private Sub cmbRefCondi_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbRefCondi.SelectedIndexChanged
-        Select_CondicionPrediccion((Me))
+        Select_CondicionPrediccion(Me)
     End Sub
 
     ''' <summary>

@@ -81,7 +81,7 @@ Partial Public Class frmPrediccion
         ' radius of zero gives Infinity, or NaN when both radii are zero, and no error is raised.
         Dim RelMeca_D As Double = RelMeca_M * (RadDes_D / RadDes_M)
 
-        Call Calcular_Teoria(0)
+        Call Calcular_Teoria(False)
 
         Dim objHoja As Excel.Worksheet
 

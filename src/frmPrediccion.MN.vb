@@ -7,13 +7,13 @@ Partial Public Class frmPrediccion
     ''' </summary>
     Private Sub Calcular_MN_SIMPLE(ByVal OnLine As Boolean)
         Dim P_EjeTra, P_EjeDel, Pt, DEL1, AltEng, Batalla, AutoT, Nk, Hm, AlturaSeccion, RadioEjeNeu, RadioEjeNeu2, RelMec As Double
-        Dim NC1, Klobet1, Radio1, Ancho1, Balon1, Coef_Ro1, PresionHinch1, Pend_S1 As Double
-        Dim DDM1, DH1, Dsm1, HSec1, RRK1, M1, Coef_k1, RK1, RK_tot, MK, MUt, MUn As Double
-        Dim CoefEje As String
+        Dim NC1, RadioEst1, Radio1, DiamLlanta1, Balon1, Pulgadas, DiamSinCar, Pend_S1 As Double
+        Dim DDM1, DH1, PesoMax1, HSec1, RRK1, M1, Coef_k1, RK1, RK_tot, MK, MUt, MUn As Double
+        Dim sMensaje As String
         Dim MU, Delta As Double
-        Dim Radio2, Ancho2, Balon2, Klobet2, NC2, PostLobLibre As Double
-        Dim DEL2, RRK2, M2, DDM2, Dsm2, DH2, DHM2, HSec2, RK2, Coef_k2 As Double
-        Dim HRLim1 As String
+        Dim Radio2, DiamLlanta2, Balon2, RadioEst2, NC2, RelAvance As Double
+        Dim DEL2, RRK2, M2, DDM2, PesoMax2, DH2, DHM2, HSec2, RK2, Coef_k2 As Double
+        Dim Modelo As String
         Dim KFt As Double
         Dim FT As Double
         Dim Coef_M1, Coef_M2 As Double
@@ -23,7 +23,7 @@ Partial Public Class frmPrediccion
 
         'Define una subrutina para los errores generados
         On Error GoTo ERRORMEN
-        CoefEje = "ERRCALCULO"
+        sMensaje = "ERRCALCULO"
 
         'Toma las variables del frmPrediccion y le da nombre a cada tipo de variable, los valores no se almacenan en ningun lado.
         P_EjeTra = txtPesEjeTra.Text
@@ -43,36 +43,36 @@ Partial Public Class frmPrediccion
         RadioEjeNeu = txtRadRod1.Text
 
         RelMec = txtRelMeca.Text
-        HRLim1 = ""
+        Modelo = ""
 
 
         'Llama al procedimiento  ==>>  Select_Neumatico_OtrosCampos
-        vbmBaseDatos.Select_NeumaticoOtrosCampos("Tra", Me.cmbRefNeuTra.Text, Klobet1, Ancho1, Dsm1, Coef_Ro1, HRLim1, PresionHinch1)
+        vbmBaseDatos.Select_NeumaticoOtrosCampos("Tra", Me.cmbRefNeuTra.Text, RadioEst1, DiamLlanta1, PesoMax1, Pulgadas, Modelo, DiamSinCar)
 
         'Almacena la referencia de los neumaticos y sus diametrso.
         Balon2 = txtBalon2.Text
         Radio2 = txtDiamLl2.Text
         RadioEjeNeu2 = txtRadRod2.Text
-        vbmBaseDatos.Select_NeumaticoOtrosCampos("Del", Me.cmbRefNeuDel.Text, Klobet2, Ancho2, Dsm2, Coef_Ro1, HRLim1, PresionHinch1)
+        vbmBaseDatos.Select_NeumaticoOtrosCampos("Del", Me.cmbRefNeuDel.Text, RadioEst2, DiamLlanta2, PesoMax2, Pulgadas, Modelo, DiamSinCar)
 
         'Calculos
-        PostLobLibre = RelMec * (RadioEjeNeu2 / RadioEjeNeu)
+        RelAvance = RelMec * (RadioEjeNeu2 / RadioEjeNeu)
 
-        DEL1 = (Radio1 / 2) - Klobet1
-        DEL2 = (Radio2 / 2) - Klobet2
+        DEL1 = (Radio1 / 2) - RadioEst1
+        DEL2 = (Radio2 / 2) - RadioEst2
 
         CE_DEL1 = DEL1
         CE_DEL2 = DEL2
 
-        ' Scales the deflection by the per-tyre load (half the axle load) over Dsm1.
-        DDM1 = DEL1 * ((P_EjeTra / 2) / Dsm1)
-        DDM2 = DEL2 * ((P_EjeDel / 2) / Dsm2)
+        ' Scales the deflection by the per-tyre load (half the axle load) over PesoMax1.
+        DDM1 = DEL1 * ((P_EjeTra / 2) / PesoMax1)
+        DDM2 = DEL2 * ((P_EjeDel / 2) / PesoMax2)
 
         CE_DELM1 = DDM1
         CE_DELM2 = DDM2
 
-        HSec1 = (Radio1 - Ancho1) / 2
-        HSec2 = (Radio2 - Ancho2) / 2
+        HSec1 = (Radio1 - DiamLlanta1) / 2
+        HSec2 = (Radio2 - DiamLlanta2) / 2
 
         'Despliegue de resultados
         If OnLine Then txtAltSecTo_h1.Text = HSec1
@@ -129,8 +129,8 @@ Partial Public Class frmPrediccion
             txtReacVer1.Text = RVD
             txtReacVer2.Text = RVT
 
-            DDM1 = DEL1 * ((RVD / 2) / Dsm1)
-            DDM2 = DEL2 * ((RVT / 2) / Dsm2)
+            DDM1 = DEL1 * ((RVD / 2) / PesoMax1)
+            DDM2 = DEL2 * ((RVT / 2) / PesoMax2)
 
             txtDefleMod_Dm1.Text = DDM1
             txtDefleMod_Dm2.Text = DDM2
@@ -191,7 +191,7 @@ Partial Public Class frmPrediccion
 
             ' From here on, any error shows the slip message instead of the general calculation
             ' one.
-            CoefEje = "ERRDESLIZA"
+            sMensaje = "ERRDESLIZA"
             ' Inverts TMax = k1 + Dw(1 - e^(-Fstar·s)) to find s. A finite result needs TMax - k1
             ' < Dw. Math.Log does not raise on a zero or negative argument, so a NaN or infinite
             ' result is sent to the ERRDESLIZA message here.
@@ -204,7 +204,7 @@ Partial Public Class frmPrediccion
         Exit Sub
         'Describe un error que se genera en los procedimientos .
 ERRORMEN:
-        Call PresentarMensaje(CoefEje)
+        Call PresentarMensaje(sMensaje)
     End Sub
 
 
@@ -215,23 +215,23 @@ ERRORMEN:
     Private Sub Calcular_MN_DOBLE(ByVal OnLine As Boolean)
         Dim P_EjeTra, Pt, AltEng, Batalla, V, AlturaSeccion, RadioEjeNeu, RadioEjeNeu2 As Double
         Dim Nk, AutoT As Double
-        Dim DEL1, NC1, Klobet1, Radio1, Ancho1, Balon1, Coef_Ro1, PresionHinch1, Pend_S1 As Double
-        Dim DDM1, DH1, Dsm1, HSec1, RRK1, M1, Coef_k1, RK1, RK_tot, MK, RelMec As Double
+        Dim DEL1, NC1, RadioEst1, Radio1, DiamLlanta1, Balon1, Pulgadas, DiamSinCar, Pend_S1 As Double
+        Dim DDM1, DH1, PesoMax1, HSec1, RRK1, M1, Coef_k1, RK1, RK_tot, MK, RelMec As Double
         Dim Hm, MUt, MUn, RCoefMun_VectTract, RCoefMun_VectDer, RCoefMut_VectTract, RCoefMut_VectDer As Double
         Dim P_EjeDel As Double
         Dim MU As Double
-        Dim Radio2, Ancho2, Balon2, Klobet2, NC2, PostLobLibre As Double
-        Dim DEL2, RRK2, M2, DDM2, Dsm2, DH2, DHM2, HSec2, RK2, Coef_k2 As Double
-        Dim HRLim1 As String
+        Dim Radio2, DiamLlanta2, Balon2, RadioEst2, NC2, RelAvance As Double
+        Dim DEL2, RRK2, M2, DDM2, PesoMax2, DH2, DHM2, HSec2, RK2, Coef_k2 As Double
+        Dim Modelo As String
         Dim KFt As Double
         Dim FT As Double
         Dim Coef_M1, Coef_M2, MUn1, MUt1, MUn2, MUt2, Delta2, MUnM, Delta As Double
-        Dim Cd As String
+        Dim sMensaje As String
         Dim TMax As Double
 
         'Define una subrutina para los errores generados en los proceddiemitnos 
         On Error GoTo ERRORMEN
-        Cd = "ERRCALCULO"
+        sMensaje = "ERRCALCULO"
 
         'Toma las variables del frmPrediccion y le da nombre a cada tipo de variable, los valores no se almacenan en ningun lado.
         P_EjeTra = txtPesEjeTra.Text
@@ -249,23 +249,23 @@ ERRORMEN:
         RadioEjeNeu = txtRadRod1.Text
 
         RelMec = txtRelMeca.Text
-        HRLim1 = ""
+        Modelo = ""
 
 
         'Llama al procedimiento  ==>>  Select_Neumatico_OtrosCampos
-        vbmBaseDatos.Select_NeumaticoOtrosCampos("Tra", Me.cmbRefNeuTra.Text, Klobet1, Ancho1, Dsm1, Coef_Ro1, HRLim1, PresionHinch1)
+        vbmBaseDatos.Select_NeumaticoOtrosCampos("Tra", Me.cmbRefNeuTra.Text, RadioEst1, DiamLlanta1, PesoMax1, Pulgadas, Modelo, DiamSinCar)
 
         'Almacena la referencia de los neumaticos y sus diametrso.
         Balon2 = txtBalon2.Text
         Radio2 = txtDiamLl2.Text
         RadioEjeNeu2 = txtRadRod2.Text
-        vbmBaseDatos.Select_NeumaticoOtrosCampos("Del", Me.cmbRefNeuDel.Text, Klobet2, Ancho2, Dsm2, Coef_Ro1, HRLim1, PresionHinch1)
+        vbmBaseDatos.Select_NeumaticoOtrosCampos("Del", Me.cmbRefNeuDel.Text, RadioEst2, DiamLlanta2, PesoMax2, Pulgadas, Modelo, DiamSinCar)
 
         'Calculos
-        PostLobLibre = RelMec * (RadioEjeNeu2 / RadioEjeNeu)
+        RelAvance = RelMec * (RadioEjeNeu2 / RadioEjeNeu)
 
-        DEL1 = (Radio1 / 2) - Klobet1
-        DEL2 = (Radio2 / 2) - Klobet2
+        DEL1 = (Radio1 / 2) - RadioEst1
+        DEL2 = (Radio2 / 2) - RadioEst2
 
         If OnLine Then txtDeflexion_D1.Text = DEL1
         If OnLine Then txtDeflexion_D2.Text = DEL2
@@ -273,14 +273,14 @@ ERRORMEN:
         CE_DEL1 = DEL1
         CE_DEL2 = DEL2
 
-        DDM1 = DEL1 * ((P_EjeTra / 2) / Dsm1)
-        DDM2 = DEL2 * ((P_EjeDel / 2) / Dsm2)
+        DDM1 = DEL1 * ((P_EjeTra / 2) / PesoMax1)
+        DDM2 = DEL2 * ((P_EjeDel / 2) / PesoMax2)
 
         CE_DELM1 = DDM1
         CE_DELM2 = DDM2
 
-        HSec1 = (Radio1 - Ancho1) / 2
-        HSec2 = (Radio2 - Ancho2) / 2
+        HSec1 = (Radio1 - DiamLlanta1) / 2
+        HSec2 = (Radio2 - DiamLlanta2) / 2
 
         'Despliegue de resultados
         If OnLine Then txtAltSecTo_h1.Text = HSec1
@@ -325,8 +325,8 @@ ERRORMEN:
             txtReacVer2.Text = RVT
 
 
-            DDM1 = DEL1 * ((RVD / 2) / Dsm1)
-            DDM2 = DEL2 * ((RVT / 2) / Dsm2)
+            DDM1 = DEL1 * ((RVD / 2) / PesoMax1)
+            DDM2 = DEL2 * ((RVT / 2) / PesoMax2)
 
 
             txtDefleMod_Dm1.Text = DDM1
@@ -377,14 +377,14 @@ ERRORMEN:
             ' traction.
             MUt = FuerTang - (RVD * MUn1) - (RVD * Coef_k1) - (RVT * MUn2) - (RVT * Coef_k2)
 
-            Cd = "ERRDESLIZA"
+            sMensaje = "ERRDESLIZA"
             ' Newton starts from zero slip.
             TMax = 0
-            TMax = Raiz_MN(TMax, RVD, RVT, MUt, PostLobLibre, RCoefMun_VectTract, RCoefMut_VectTract, MUn1, MUn2)
+            TMax = Raiz_MN(TMax, RVD, RVT, MUt, RelAvance, RCoefMun_VectTract, RCoefMut_VectTract, MUn1, MUn2)
 
             ' Converts tyre set 1 slip into tyre set 2 slip. For example, AD = 1.05 and TMax =
             ' 0.10 give 0.15 / 1.05 ≈ 0.143, shown as 14.3.
-            Delta = (TMax + (PostLobLibre - 1)) / PostLobLibre
+            Delta = (TMax + (RelAvance - 1)) / RelAvance
 
             TMax = 100 * TMax
             Delta = 100 * Delta
@@ -397,7 +397,7 @@ ERRORMEN:
         Exit Sub
         'Describe un error que se genera en los procedimientos .
 ERRORMEN:
-        Call PresentarMensaje(Cd)
+        Call PresentarMensaje(sMensaje)
     End Sub
 
     ''' <summary>
@@ -414,7 +414,7 @@ ERRORMEN:
 
         'Define una subrutina para los errores generados en los proceddiemitnos 
         On Error GoTo ERRORMEN
-        Dim Cd As String = "ERRCALCULO"
+        Dim sMensaje As String = "ERRCALCULO"
 
         'Hallar raices por el método de newton
         eps = 0.00001
@@ -451,7 +451,7 @@ L0:
 
         'Describe un error que se genera en los procedimientos .
 ERRORMEN:
-        Call PresentarMensaje(Cd)
+        Call PresentarMensaje(sMensaje)
     End Function
 
     ''' <summary>
