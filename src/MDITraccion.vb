@@ -11,7 +11,7 @@ Public Class MDITraccion
     Private m_ChildFormNumber As Integer
 
     'Visualizamos un nuevo formulario
-    Private Sub ShowNewForm(ByVal sender As Object, ByVal e As EventArgs) Handles mnuArcCfg.Click, toolAccederCFG.Click
+    Private Sub mnuArcCfg_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuArcCfg.Click, toolAccederCFG.Click
 
         ' The language is read before the dialog opens because ShowDialog blocks until it closes,
         ' so the check below sees whether frmConfiguracion changed it.
@@ -35,7 +35,7 @@ Public Class MDITraccion
     End Sub
 
     'Salimos
-    Private Sub ExitToolsStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuArcSal.Click
+    Private Sub mnuArcSal_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuArcSal.Click
         Dim iv_MarcaMensaje As String = ""
         ' When the message id is missing for the current language, a fallback text naming the id
         ' and language is shown, so the exit prompt still has text.
@@ -49,7 +49,7 @@ Public Class MDITraccion
         End If
     End Sub
 
-    Private Sub CutToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuFicNeD.Click
+    Private Sub mnuFicNeD_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuFicNeD.Click
 
         ' Create a new instance of the form to be created.
         Dim ChildForm As New frmListNeuDel()
@@ -61,7 +61,7 @@ Public Class MDITraccion
 
     End Sub
 
-    Private Sub CopyToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuFicCon.Click
+    Private Sub mnuFicCon_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuFicCon.Click
 
         ' Create a new instance of the form to be created.
         Dim ChildForm As New frmListCondi()
@@ -217,7 +217,7 @@ Public Class MDITraccion
 
     End Sub
 
-    Private Sub OpenToolStripButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles toolCrearPrediccion.Click
+    Private Sub toolCrearPrediccion_Click(ByVal sender As Object, ByVal e As EventArgs) Handles toolCrearPrediccion.Click
         ' Same as the Crear Predicción menu item. Keep the two in step.
         Dim prediccion As New frmPrediccion
         prediccion.xti_TipOpera = "ALTA"
